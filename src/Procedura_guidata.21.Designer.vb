@@ -1,0 +1,57 @@
+Partial Class Procedura_guidata
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents DratefenGroupBoxRubricaEstesa As EasyQuadaTo.DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxAggiungereRubrica As EasyQuadaTo.DratefenGroupBox
+    Friend WithEvents txtCodiceInternazionaleRubrica As System.Windows.Forms.TextBox
+    Friend WithEvents Label244 As System.Windows.Forms.Label
+    Friend WithEvents Label364 As System.Windows.Forms.Label
+    Friend WithEvents txtNumeroAggiungereRubrica As System.Windows.Forms.TextBox
+    Friend WithEvents Label365 As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxPaeseRubrica As System.Windows.Forms.ComboBox
+    Friend WithEvents btnAggiungiRubrica As System.Windows.Forms.Button
+    Friend WithEvents ProgressBar2 As System.Windows.Forms.ProgressBar
+    Friend WithEvents btnCancellaTuttaRubrica As System.Windows.Forms.Button
+    Friend WithEvents Label245 As System.Windows.Forms.Label
+    Friend WithEvents btnLeggiTuttaRubrica As System.Windows.Forms.Button
+    Friend WithEvents btnCancellaRubrica As System.Windows.Forms.Button
+    Friend WithEvents DratefenGroupBox19 As EasyQuadaTo.DratefenGroupBox
+    Friend WithEvents txtContenutoRubrica As System.Windows.Forms.TextBox
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents DratefenGroupBoxDataOra As EasyQuadaTo.DratefenGroupBox
+    Friend WithEvents ButtonAggiornaDataOra As System.Windows.Forms.Button
+    Friend WithEvents NumUpDownSecond As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label362 As System.Windows.Forms.Label
+    Friend WithEvents NumUpDownMinute As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumUpDownHour As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label360 As System.Windows.Forms.Label
+    Friend WithEvents Label361 As System.Windows.Forms.Label
+    Friend WithEvents NumUpDownYear As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumUpDownMonth As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumUpDownDay As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Label358 As System.Windows.Forms.Label
+    Friend WithEvents Label357 As System.Windows.Forms.Label
+    Friend WithEvents Label355 As System.Windows.Forms.Label
+    Friend WithEvents txtSecondiSquillo As System.Windows.Forms.TextBox
+    Friend WithEvents LabelSecondiComandoCostoZero As System.Windows.Forms.Label
+    Friend WithEvents numUpDownIndiceRubricaCancellare As System.Windows.Forms.NumericUpDown
+    Friend WithEvents DratefenGroupBox21 As EasyQuadaTo.DratefenGroupBox
+    Friend WithEvents Label374 As System.Windows.Forms.Label
+    Friend WithEvents Label375 As System.Windows.Forms.Label
+    Friend WithEvents comboBoxRingAckVoce As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxRingAckDati As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBoxSmsAckDati As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelSecondiBlackout As System.Windows.Forms.Label
+    Friend WithEvents LabelComandoVrete As System.Windows.Forms.Label
+    Friend WithEvents TextBoxSecondiVrete As System.Windows.Forms.TextBox
+    Friend WithEvents ComboBoxComandoBlackout As System.Windows.Forms.ComboBox
+    Friend WithEvents Label112 As System.Windows.Forms.Label
+    Friend WithEvents Label489 As System.Windows.Forms.Label
+    Friend WithEvents Label490 As System.Windows.Forms.Label
+    Friend WithEvents CheckBoxEsegueAzioneVRete As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBoxInviaSMSVrete As System.Windows.Forms.CheckBox
+    Friend WithEvents ButtonAvanzata As System.Windows.Forms.Button
+    Friend WithEvents ButtonAntifurto As System.Windows.Forms.Button
+    Friend WithEvents ButtonBlackout As System.Windows.Forms.Button
+    Friend WithEvents ButtonVending As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,4 @@
+Partial Class Procedura_guidata
+    Inherits System.Windows.Forms.Form
+
+End Class
