@@ -304,7 +304,7 @@ Partial Public Class Procedura_guidata
     ''' If the user does not confirm, the unit is reset, the wizard returns to stage 0 and the close
     ''' is cancelled. If the user confirms, the unit is reset and the form closes.
     ''' </summary>
-    Private Sub Procedura_guidata_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub Procedura_guidata_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         If Not visualizzaConfermaMsg(My.Resources.FinePrg) Then
             If serialCommProc IsNot Nothing Then
 

@@ -127,7 +127,7 @@ Partial Public Class Procedura_guidata
         Timer4.Start()
     End Sub
 
-    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click
+    Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click, btnHelp.Click
         showHelp()
     End Sub
 

@@ -50,7 +50,7 @@ Partial Class Procedura_guidata
     Public Shared Tipo_applicazione As Object
 
 
-    Private Sub Procedura_guidata_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Procedura_guidata_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim a As System.Version
         Dim i As Integer
 
@@ -183,7 +183,7 @@ Partial Class Procedura_guidata
 
     End Function
 
-    Private Sub Procedura_guidata_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub Procedura_guidata_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         ' the serial COM needs to be closed
         If (mCom.Serial_isOpen) Then
             mCom.Serial_Close()

@@ -17,7 +17,7 @@ Partial Class Procedura_guidata
     Friend WithEvents TextBoxSecondiTot4 As System.Windows.Forms.TextBox
     Friend WithEvents LabelSecondiTot4 As System.Windows.Forms.Label
     Friend WithEvents Label497 As System.Windows.Forms.Label
-    Protected WithEvents DratefenGroupBoxSMSTot1 As Controlli.DratefenGroupBox
+    Protected WithEvents DratefenGroupBoxSMSTot1 As DratefenGroupBox
     Friend WithEvents Label142 As System.Windows.Forms.Label
     Friend WithEvents TextBoxAlarmTextTot1 As System.Windows.Forms.TextBox
     Friend WithEvents NumericUpDownAlarmValueTot1 As System.Windows.Forms.NumericUpDown
@@ -30,9 +30,9 @@ Partial Class Procedura_guidata
     Protected WithEvents ComboBoxAlarmEnableTot1 As System.Windows.Forms.ComboBox
     Protected WithEvents Label158 As System.Windows.Forms.Label
     Friend WithEvents Label159 As System.Windows.Forms.Label
-    Friend WithEvents DratefenGroupBoxAlarmTot2 As Controlli.DratefenGroupBox
-    Friend WithEvents DratefenGroupBoxComandoTot2 As Controlli.DratefenGroupBox
-    Friend WithEvents DratefenGroupBoxSMSTot2 As Controlli.DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxAlarmTot2 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxComandoTot2 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxSMSTot2 As DratefenGroupBox
     Friend WithEvents NumericUpDownAlarmValueTot2 As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label267 As System.Windows.Forms.Label
     Friend WithEvents TextBoxAlarmTextTot2 As System.Windows.Forms.TextBox
@@ -46,9 +46,9 @@ Partial Class Procedura_guidata
     Protected WithEvents Label294 As System.Windows.Forms.Label
     Protected WithEvents Label295 As System.Windows.Forms.Label
     Protected WithEvents TabPage36 As System.Windows.Forms.TabPage
-    Friend WithEvents DratefenGroupBoxAlarmTot3 As Controlli.DratefenGroupBox
-    Friend WithEvents DratefenGroupBoxComandoTot3 As Controlli.DratefenGroupBox
-    Friend WithEvents DratefenGroupBoxSMSTot3 As Controlli.DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxAlarmTot3 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxComandoTot3 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxSMSTot3 As DratefenGroupBox
     Friend WithEvents NumericUpDownAlarmValueTot3 As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label299 As System.Windows.Forms.Label
     Friend WithEvents TextBoxAlarmTextTot3 As System.Windows.Forms.TextBox
@@ -62,9 +62,9 @@ Partial Class Procedura_guidata
     Protected WithEvents Label368 As System.Windows.Forms.Label
     Protected WithEvents Label376 As System.Windows.Forms.Label
     Protected WithEvents TabPage25 As System.Windows.Forms.TabPage
-    Friend WithEvents DratefenGroupBoxAlarmTot4 As Controlli.DratefenGroupBox
-    Friend WithEvents DratefenGroupBoxComandoTot4 As Controlli.DratefenGroupBox
-    Friend WithEvents DratefenGroupBoxSMSTot4 As Controlli.DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxAlarmTot4 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxComandoTot4 As DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxSMSTot4 As DratefenGroupBox
     Friend WithEvents NumericUpDownAlarmValueTot4 As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label498 As System.Windows.Forms.Label
     Friend WithEvents TextBoxAlarmTextTot4 As System.Windows.Forms.TextBox
@@ -80,7 +80,7 @@ Partial Class Procedura_guidata
     Friend WithEvents TabPage40 As System.Windows.Forms.TabPage
     Friend WithEvents Label160 As System.Windows.Forms.Label
     Protected WithEvents ComboBoxAlarmEnableTempMAX As System.Windows.Forms.ComboBox
-    Friend WithEvents DratefenGroupBoxAllarmeTempMAX As Controlli.DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxAllarmeTempMAX As DratefenGroupBox
     Friend WithEvents LabelSecondiTmax As System.Windows.Forms.Label
     Friend WithEvents LabelComandoTmax As System.Windows.Forms.Label
     Friend WithEvents TextBoxSecondiTmax As System.Windows.Forms.TextBox
@@ -103,7 +103,7 @@ Partial Class Procedura_guidata
     Friend WithEvents TabPage170 As System.Windows.Forms.TabPage
     Friend WithEvents Label82 As System.Windows.Forms.Label
     Protected WithEvents ComboBoxAlarmEnableTempMIN As System.Windows.Forms.ComboBox
-    Friend WithEvents DratefenGroupBoxAllarmeTempMIN As Controlli.DratefenGroupBox
+    Friend WithEvents DratefenGroupBoxAllarmeTempMIN As DratefenGroupBox
     Friend WithEvents LabelSecondiTmin As System.Windows.Forms.Label
     Friend WithEvents LabelComandoTmin As System.Windows.Forms.Label
     Friend WithEvents TextBoxSecondiTmin As System.Windows.Forms.TextBox
@@ -119,12 +119,12 @@ Partial Class Procedura_guidata
     Friend WithEvents NumericUpDownAlarmValueTempMin As System.Windows.Forms.NumericUpDown
     Friend WithEvents Label313 As System.Windows.Forms.Label
     Friend WithEvents Label372 As System.Windows.Forms.Label
-    Friend WithEvents NumericUpDownTempHyst2 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NumericUpDownTempHyst2 As System.Windows.Forms.TextBox
     Friend WithEvents Label535 As System.Windows.Forms.Label
     Friend WithEvents Label536 As System.Windows.Forms.Label
     Friend WithEvents Label537 As System.Windows.Forms.Label
     Friend WithEvents TabPage39 As System.Windows.Forms.TabPage
-    Friend WithEvents DratefenGroupBox13 As Controlli.DratefenGroupBox
+    Friend WithEvents DratefenGroupBox13 As DratefenGroupBox
     Protected WithEvents ComboBoxOutType1 As System.Windows.Forms.ComboBox
     Friend WithEvents Label228 As System.Windows.Forms.Label
     Protected WithEvents ComboBoxOutType2 As System.Windows.Forms.ComboBox
