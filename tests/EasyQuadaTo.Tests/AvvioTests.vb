@@ -1,0 +1,57 @@
+Imports EasyQuadaTo
+
+''' <summary>The start and the wizard's own buttons: Next, Back, Home and Exit.</summary>
+Public Class AvvioTests
+
+    <Fact>
+    Public Sub FirstStartAsksTheLanguageAndLaterStartsDoNot()
+        Ui.Run(Sub()
+                   Dim file As String = Path.GetTempFileName()
+                   Using d As New Dialoghi()
+                       Assert.Equal("en", Global.EasyQuadaTo.My.MyApplication.LeggiLingua(file))
+                       Assert.Equal({"frmSelezioneLinguaggio"}, d.Testi)
+                       Assert.Equal("en", clsINI.INI_LEGGI(file, "GENERAL", "LANGUAGE", ""))
+                       Assert.Equal("en", Global.EasyQuadaTo.My.MyApplication.LeggiLingua(file))
+                       Assert.Single(d.Testi)
+                   End Using
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WizardOpensOnItsFirstPageAndNextBackHomeMoveIt()
+        Ui.Run(Sub()
+                   Dim f As Procedura_guidata = Ui.Wizard()
+                   Assert.Equal(0, Ui.Pagina(f))
+                   Assert.False(f.btnIndietro.Enabled)
+                   Ui.Clic(f.btnAvanti)
+                   Assert.Equal(1, Ui.Pagina(f))
+                   Assert.False(f.btnAvanti.Enabled)
+                   Ui.Imposta(f, "stato", 10)
+                   f.btnAvanti.Enabled = True
+                   Ui.Clic(f.btnAvanti)
+                   Assert.Equal(50, Ui.Pagina(f))
+                   Ui.Clic(f.ButtonHome)
+                   Assert.Equal(0, Ui.Pagina(f))
+                   Assert.True(f.btnAvanti.Enabled)
+                   Assert.False(f.btnIndietro.Enabled)
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ExitAsksAndClosesOnlyOnYes()
+        Ui.Run(Sub()
+                   Dim f As Procedura_guidata = Ui.Wizard()
+                   Using d As New Dialoghi(DialogResult.Cancel, DialogResult.OK)
+                       f.ExitToolStripMenuItem.PerformClick()
+                       Application.DoEvents()
+                       Assert.True(f.Visible)
+                       f.ExitToolStripMenuItem.PerformClick()
+                       Application.DoEvents()
+                       Assert.False(f.Visible)
+                       Assert.Equal({Global.EasyQuadaTo.My.Resources.FinePrg, Global.EasyQuadaTo.My.Resources.FinePrg}, d.Testi)
+                   End Using
+               End Sub)
+    End Sub
+
+End Class
