@@ -360,7 +360,7 @@ Partial Public Class Procedura_guidata
                 ' and 5 directly from their index.
                 VarModbus(0) = 0
                 VarModbus(0) = VarModbus(0) + ComboBoxRingAckDati.SelectedIndex * 16 + ComboBoxSmsAckDati.SelectedIndex * 32
-                VarModbus(0) = VarModbus(0) + ComboBoxRingAckDati.SelectedIndex * 2 ^ 8 + ComboBoxRingAckDati.SelectedIndex * 2 ^ 9
+                VarModbus(0) = VarModbus(0) + ComboBoxRingAckDati.SelectedIndex * 2 ^ 8 + ComboBoxSmsAckDati.SelectedIndex * 2 ^ 9
                 VarModbus(0) = VarModbus(0) + ComboBoxPin.SelectedIndex * 2 + ComboBoxRedirezioneSMS.SelectedIndex * 4 + ComboBoxCreditMode.SelectedIndex * 8 + comboAbilRubrica.SelectedIndex * 2 ^ 6
             End If
 

@@ -55,8 +55,9 @@ Partial Public Class Procedura_guidata
             cmbModbusCom.SelectedIndex = 0
             For i = 0 To coms.Length - 1
                 If checkConnected(coms(i)) Then
-                    txtStato.Text = My.Resources.StNonConnesso
-                    Return False
+                    cmbModbusCom.SelectedIndex = i
+                    showStatoConnesso()
+                    Return True
                 End If
             Next
         End If
