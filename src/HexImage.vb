@@ -35,8 +35,13 @@ Public Class HexImage
         Throw New NotImplementedException()
     End Function
 
+    ''' <summary>One step of CRC-16 (polynomial &amp;H1021, as CRC-16/XMODEM) over one byte.</summary>
     Public Function UpdateCRC(ByVal crc As UInt16, ByVal data As Byte) As UInt16
-        Throw New NotImplementedException()
+        Dim c As Integer = crc Xor (CInt(data) << 8)
+        For i As Integer = 1 To 8
+            c = If((c And &H8000) <> 0, (c << 1) Xor &H1021, c << 1) And &HFFFF
+        Next
+        Return CUShort(c)
     End Function
 
     Public Sub ExtractHexImageBytes(ByRef crc As UInt16, ByVal buffer() As Byte, ByVal offset As Integer, ByVal address As UInteger, ByVal count As Integer)
