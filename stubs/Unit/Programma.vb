@@ -29,6 +29,7 @@ Module Programma
             Return 2
         End If
         dump = args(0) & ".regs"
+        IO.File.Delete(args(0) & ".cmd")
         Dim linea As New Linea(args(0), New ModbusRtu(unita), unita)
         AddHandler linea.Trattato, AddressOf Salva
         Salva()
