@@ -30,10 +30,32 @@ Public Class AvvioTests
                    f.btnAvanti.Enabled = True
                    Ui.Clic(f.btnAvanti)
                    Assert.Equal(50, Ui.Pagina(f))
+                   Ui.Imposta(f, "stato", 7)
+                   For Each pagina As Integer In {6, 3, 43, 1}
+                       Ui.Clic(f.btnIndietro)
+                       Assert.Equal(pagina, Ui.Pagina(f))
+                   Next
+                   Assert.False(f.btnAvanti.Enabled)
                    Ui.Clic(f.ButtonHome)
                    Assert.Equal(0, Ui.Pagina(f))
                    Assert.True(f.btnAvanti.Enabled)
                    Assert.False(f.btnIndietro.Enabled)
+                   f.Dispose()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub LanguageMenuSavesTheChoiceAndWarnsOfTheRestart()
+        Ui.Run(Sub()
+                   Dim file As String = Ui.Ini()
+                   Dim f As Procedura_guidata = Ui.Wizard(file)
+                   clsINI.INI_SCRIVI(file, "GENERAL", "LANGUAGE", "it")
+                   Using d As New Dialoghi()
+                       f.LinguaToolStripMenuItem1.PerformClick()
+                       Application.DoEvents()
+                       Assert.Equal({"frmSelezioneLinguaggio", Global.EasyQuadaTo.My.Resources.avvertimentoRestart}, d.Testi)
+                   End Using
+                   Assert.Equal("en", clsINI.INI_LEGGI(file, "GENERAL", "LANGUAGE", ""))
                    f.Dispose()
                End Sub)
     End Sub
