@@ -299,7 +299,7 @@ Partial Public Class Procedura_guidata
         mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
         response = mRtu.Read_Holding_Registers(268, 1)
         newDecimalPoint = response(0) And &H3
-        newDecimalValue = New frmSetContatore(TextBoxTot3.Text, newDecimalPoint)
+        newDecimalValue = New frmSetContatore(TextBoxTot4.Text, newDecimalPoint)
         If newDecimalValue.ShowDialog() = Windows.Forms.DialogResult.OK Then
             newData = New Int32(1) {}
             newData(0) = CInt(((newDecimalValue.numNewVal.Value * (10 ^ newDecimalPoint)) And &HFFFF0000) / 65536)
