@@ -645,7 +645,7 @@ Partial Public Class Procedura_guidata
             End If
 
         ElseIf Tipo_applicazione = Applicazione.SOLARE Then
-            ' SOLARE has no step 33, so 38 goes back to 32. 30 goes back to 25, skipping 26 to 28.
+            ' SOLARE has no step 33, so 38 goes back to 32. 30 goes back to 48, as Next came.
             If stato = 3 Then
                 stato = 43
                 btnIndietro.Enabled = True
@@ -750,7 +750,7 @@ Partial Public Class Procedura_guidata
                 btnIndietro.Enabled = True
                 btnAvanti.Enabled = True
             ElseIf stato = 30 Then
-                stato = 25
+                stato = 48
                 btnIndietro.Enabled = True
                 btnAvanti.Enabled = True
             ElseIf stato = 31 Then
