@@ -244,7 +244,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -354,7 +354,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -434,7 +434,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -525,7 +525,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -637,7 +637,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -788,7 +788,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -887,7 +887,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -983,7 +983,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
