@@ -244,7 +244,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -354,7 +354,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -434,7 +434,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -525,7 +525,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -637,7 +637,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -645,7 +645,7 @@ Partial Public Class Procedura_guidata
             End If
 
         ElseIf Tipo_applicazione = Applicazione.SOLARE Then
-            ' SOLARE has no step 33, so 38 goes back to 32. 30 goes back to 25, skipping 26 to 28.
+            ' SOLARE has no step 33, so 38 goes back to 32. 30 goes back to 48, as Next came.
             If stato = 3 Then
                 stato = 43
                 btnIndietro.Enabled = True
@@ -750,7 +750,7 @@ Partial Public Class Procedura_guidata
                 btnIndietro.Enabled = True
                 btnAvanti.Enabled = True
             ElseIf stato = 30 Then
-                stato = 25
+                stato = 48
                 btnIndietro.Enabled = True
                 btnAvanti.Enabled = True
             ElseIf stato = 31 Then
@@ -788,7 +788,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -887,7 +887,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
@@ -983,7 +983,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 35 Then
                 stato = 34
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
             ElseIf stato = 36 Then
                 stato = 35
                 btnIndietro.Enabled = True
