@@ -846,6 +846,12 @@ Namespace My.Resources
             End Get
         End Property
         
+        Friend ReadOnly Property HelpNonAperto() As String
+            Get
+                Return ResourceManager.GetString("HelpNonAperto", resourceCulture)
+            End Get
+        End Property
+        
         Friend ReadOnly Property HexFail() As String
             Get
                 Return ResourceManager.GetString("HexFail", resourceCulture)
@@ -1625,6 +1631,18 @@ Namespace My.Resources
         Friend ReadOnly Property versioneAggiornata() As String
             Get
                 Return ResourceManager.GetString("versioneAggiornata", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property versioneNonImpostata() As String
+            Get
+                Return ResourceManager.GetString("versioneNonImpostata", resourceCulture)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property versioneNonLetta() As String
+            Get
+                Return ResourceManager.GetString("versioneNonLetta", resourceCulture)
             End Get
         End Property
         
