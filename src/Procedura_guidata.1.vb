@@ -21,6 +21,7 @@ Partial Public Class Procedura_guidata
         statoInternazionali = New Dictionary(Of Integer, String)
         ReDim emptySimNoIndex(249)
         ReDim simNumeri(249)
+        impostaChiavi()
     End Sub
 
     Private Sub ButtonHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
