@@ -9,12 +9,14 @@ Public Class frmReportSMScomandi
         ReportViewer1.ZoomMode = Microsoft.Reporting.WinForms.ZoomMode.Percent
         ReportViewer1.ZoomPercent = 100
         ReportViewer1.RefreshReport()
+        ' The Resize that scaling raises comes before the split container has its size.
+        frmReport_Resize(Me, EventArgs.Empty)
 
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        ' Hide, not Close, so the form is not disposed here.
-        Me.Hide()
+        ' Close on a modal form only hides it; Hide left the wizard disabled under Mono.
+        Me.Close()
     End Sub
     Private Sub btnStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStampa.Click
         ReportViewer1.PrintDialog()

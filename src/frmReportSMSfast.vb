@@ -8,11 +8,13 @@ Public Class frmReportSMSfast
         Me.ReportViewer1.ZoomPercent = 100
 
         Me.ReportViewer1.RefreshReport()
+        ' The Resize that scaling raises comes before the split container has its size.
+        frmReport_Resize(Me, EventArgs.Empty)
 
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Me.Hide()
+        Me.Close()
     End Sub
 
     Private Sub btnStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStampa.Click
