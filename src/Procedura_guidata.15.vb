@@ -530,10 +530,10 @@ Partial Public Class Procedura_guidata
     Private Function getSMSFastStr(ByRef cmb As System.Windows.Forms.ComboBox, ByRef num As System.Windows.Forms.NumericUpDown) As String
         Dim ret As String
         ret = cmb.SelectedItem
-        ' The same indices 3, 4, 7 and 8 that show the seconds field get the number appended. For
-        ' example, a selected item "A" with value 30 gives "A 30".
+        ' The same indices 3, 4, 7 and 8 that show the seconds field get the seconds appended. For
+        ' example, a selected item "A" with value 30 gives "A 30s".
         If cmb.SelectedIndex = 3 Or cmb.SelectedIndex = 4 Or cmb.SelectedIndex = 7 Or cmb.SelectedIndex = 8 Then
-            ret = String.Format("{0} {1}", ret, num.Value)
+            ret = String.Format("{0} {1}s", ret, num.Value)
         End If
         Return ret
     End Function

@@ -9,86 +9,86 @@ Partial Public Class Procedura_guidata
         Dim val1, val2, val3, val4, val5, val6, val7, val0, val10, val11, val12, val13, val14, val15, val8, val9, stringagratuiti, psw As String
         Dim emp = " "
         ' Entries at index 3 and 7 take their time from numUpDownTemporizzazioneOut1, and every
-        ' other entry uses Out2. Each text gets a leading space and a trailing "s".
+        ' other entry uses Out2. Each text gets a leading space.
         If ComboBoxFast0.SelectedIndex = 3 Or ComboBoxFast0.SelectedIndex = 7 Then
-            val0 = emp & getSMSFastStr(ComboBoxFast0, numUpDownTemporizzazioneOut1) & "s"
+            val0 = emp & getSMSFastStr(ComboBoxFast0, numUpDownTemporizzazioneOut1)
         Else
-            val0 = emp & getSMSFastStr(ComboBoxFast0, numUpDownTemporizzazioneOut2) & "s"
+            val0 = emp & getSMSFastStr(ComboBoxFast0, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast1.SelectedIndex = 3 Or ComboBoxFast1.SelectedIndex = 7 Then
-            val1 = emp & getSMSFastStr(ComboBoxFast1, numUpDownTemporizzazioneOut1) & "s"
+            val1 = emp & getSMSFastStr(ComboBoxFast1, numUpDownTemporizzazioneOut1)
         Else
-            val1 = emp & getSMSFastStr(ComboBoxFast1, numUpDownTemporizzazioneOut2) & "s"
+            val1 = emp & getSMSFastStr(ComboBoxFast1, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast2.SelectedIndex = 3 Or ComboBoxFast2.SelectedIndex = 7 Then
-            val8 = emp & getSMSFastStr(ComboBoxFast2, numUpDownTemporizzazioneOut1) & "s"
+            val8 = emp & getSMSFastStr(ComboBoxFast2, numUpDownTemporizzazioneOut1)
         Else
-            val8 = emp & getSMSFastStr(ComboBoxFast2, numUpDownTemporizzazioneOut2) & "s"
+            val8 = emp & getSMSFastStr(ComboBoxFast2, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast3.SelectedIndex = 3 Or ComboBoxFast3.SelectedIndex = 7 Then
-            val9 = emp & getSMSFastStr(ComboBoxFast3, numUpDownTemporizzazioneOut1) & "s"
+            val9 = emp & getSMSFastStr(ComboBoxFast3, numUpDownTemporizzazioneOut1)
         Else
-            val9 = emp & getSMSFastStr(ComboBoxFast3, numUpDownTemporizzazioneOut2) & "s"
+            val9 = emp & getSMSFastStr(ComboBoxFast3, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast4.SelectedIndex = 3 Or ComboBoxFast4.SelectedIndex = 7 Then
-            val2 = emp & getSMSFastStr(ComboBoxFast4, numUpDownTemporizzazioneOut1) & "s"
+            val2 = emp & getSMSFastStr(ComboBoxFast4, numUpDownTemporizzazioneOut1)
         Else
-            val2 = emp & getSMSFastStr(ComboBoxFast4, numUpDownTemporizzazioneOut2) & "s"
+            val2 = emp & getSMSFastStr(ComboBoxFast4, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast5.SelectedIndex = 3 Or ComboBoxFast5.SelectedIndex = 7 Then
-            val3 = emp & getSMSFastStr(ComboBoxFast5, numUpDownTemporizzazioneOut1) & "s"
+            val3 = emp & getSMSFastStr(ComboBoxFast5, numUpDownTemporizzazioneOut1)
         Else
-            val3 = emp & getSMSFastStr(ComboBoxFast5, numUpDownTemporizzazioneOut2) & "s"
+            val3 = emp & getSMSFastStr(ComboBoxFast5, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast6.SelectedIndex = 3 Or ComboBoxFast6.SelectedIndex = 7 Then
-            val4 = emp & getSMSFastStr(ComboBoxFast6, numUpDownTemporizzazioneOut1) & "s"
+            val4 = emp & getSMSFastStr(ComboBoxFast6, numUpDownTemporizzazioneOut1)
         Else
-            val4 = emp & getSMSFastStr(ComboBoxFast6, numUpDownTemporizzazioneOut2) & "s"
+            val4 = emp & getSMSFastStr(ComboBoxFast6, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast7.SelectedIndex = 3 Or ComboBoxFast7.SelectedIndex = 7 Then
-            val5 = emp & getSMSFastStr(ComboBoxFast7, numUpDownTemporizzazioneOut1) & "s"
+            val5 = emp & getSMSFastStr(ComboBoxFast7, numUpDownTemporizzazioneOut1)
         Else
-            val5 = emp & getSMSFastStr(ComboBoxFast7, numUpDownTemporizzazioneOut2) & "s"
+            val5 = emp & getSMSFastStr(ComboBoxFast7, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast8.SelectedIndex = 3 Or ComboBoxFast8.SelectedIndex = 7 Then
-            val6 = emp & getSMSFastStr(ComboBoxFast8, numUpDownTemporizzazioneOut1) & "s"
+            val6 = emp & getSMSFastStr(ComboBoxFast8, numUpDownTemporizzazioneOut1)
         Else
-            val6 = emp & getSMSFastStr(ComboBoxFast8, numUpDownTemporizzazioneOut2) & "s"
+            val6 = emp & getSMSFastStr(ComboBoxFast8, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast9.SelectedIndex = 3 Or ComboBoxFast9.SelectedIndex = 7 Then
-            val7 = emp & getSMSFastStr(ComboBoxFast9, numUpDownTemporizzazioneOut1) & "s"
+            val7 = emp & getSMSFastStr(ComboBoxFast9, numUpDownTemporizzazioneOut1)
         Else
-            val7 = emp & getSMSFastStr(ComboBoxFast9, numUpDownTemporizzazioneOut2) & "s"
+            val7 = emp & getSMSFastStr(ComboBoxFast9, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast10.SelectedIndex = 3 Or ComboBoxFast10.SelectedIndex = 7 Then
-            val10 = emp & getSMSFastStr(ComboBoxFast10, numUpDownTemporizzazioneOut1) & "s"
+            val10 = emp & getSMSFastStr(ComboBoxFast10, numUpDownTemporizzazioneOut1)
         Else
-            val10 = emp & getSMSFastStr(ComboBoxFast10, numUpDownTemporizzazioneOut2) & "s"
+            val10 = emp & getSMSFastStr(ComboBoxFast10, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast11.SelectedIndex = 3 Or ComboBoxFast11.SelectedIndex = 7 Then
-            val11 = emp & getSMSFastStr(ComboBoxFast11, numUpDownTemporizzazioneOut1) & "s"
+            val11 = emp & getSMSFastStr(ComboBoxFast11, numUpDownTemporizzazioneOut1)
         Else
-            val11 = emp & getSMSFastStr(ComboBoxFast11, numUpDownTemporizzazioneOut2) & "s"
+            val11 = emp & getSMSFastStr(ComboBoxFast11, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast12.SelectedIndex = 3 Or ComboBoxFast12.SelectedIndex = 7 Then
-            val12 = emp & getSMSFastStr(ComboBoxFast12, numUpDownTemporizzazioneOut1) & "s"
+            val12 = emp & getSMSFastStr(ComboBoxFast12, numUpDownTemporizzazioneOut1)
         Else
-            val12 = emp & getSMSFastStr(ComboBoxFast12, numUpDownTemporizzazioneOut2) & "s"
+            val12 = emp & getSMSFastStr(ComboBoxFast12, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast13.SelectedIndex = 3 Or ComboBoxFast13.SelectedIndex = 7 Then
-            val13 = emp & getSMSFastStr(ComboBoxFast13, numUpDownTemporizzazioneOut1) & "s"
+            val13 = emp & getSMSFastStr(ComboBoxFast13, numUpDownTemporizzazioneOut1)
         Else
-            val13 = emp & getSMSFastStr(ComboBoxFast13, numUpDownTemporizzazioneOut2) & "s"
+            val13 = emp & getSMSFastStr(ComboBoxFast13, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast14.SelectedIndex = 3 Or ComboBoxFast14.SelectedIndex = 7 Then
-            val14 = emp & getSMSFastStr(ComboBoxFast14, numUpDownTemporizzazioneOut1) & "s"
+            val14 = emp & getSMSFastStr(ComboBoxFast14, numUpDownTemporizzazioneOut1)
         Else
-            val14 = emp & getSMSFastStr(ComboBoxFast14, numUpDownTemporizzazioneOut2) & "s"
+            val14 = emp & getSMSFastStr(ComboBoxFast14, numUpDownTemporizzazioneOut2)
         End If
         If ComboBoxFast15.SelectedIndex = 3 Or ComboBoxFast15.SelectedIndex = 7 Then
-            val15 = emp & getSMSFastStr(ComboBoxFast15, numUpDownTemporizzazioneOut1) & "s"
+            val15 = emp & getSMSFastStr(ComboBoxFast15, numUpDownTemporizzazioneOut1)
         Else
-            val15 = emp & getSMSFastStr(ComboBoxFast15, numUpDownTemporizzazioneOut2) & "s"
+            val15 = emp & getSMSFastStr(ComboBoxFast15, numUpDownTemporizzazioneOut2)
         End If
         stringagratuiti = String.Format("{0} : {1} {2}", My.Resources.Resources.rpCostoZero, ComboBoxComandoCostoZero.SelectedItem + vbCrLf, My.Resources.Resources.rpTitleSMSfast)
         psw = String.Format("{0} : {1}", My.Resources.Resources.rpPsw, TextBoxPasswordTascabile.Text)
