@@ -88,6 +88,10 @@ Public Class Dialoghi
                 Testi.Add(If(msg IsNot Nothing, msg.txtMessaggio.Text, f.GetType().Name))
                 If TypeOf f Is frmSelezioneLinguaggio Then
                     CType(f, frmSelezioneLinguaggio).btnOK.PerformClick()
+                ElseIf f.GetType().Name = "DialogForm" AndAlso (risposte.Count = 0 OrElse risposte.Peek() = DialogResult.OK) Then
+                    ' Mono's file dialogs give their file only through their Open button
+                    If risposte.Count > 0 Then risposte.Dequeue()
+                    CType(f.AcceptButton, Button).PerformClick()
                 Else
                     f.DialogResult = If(risposte.Count > 0, risposte.Dequeue(), DialogResult.OK)
                 End If
