@@ -16,8 +16,8 @@ Module Programma
 
     Private Const AIUTO As String =
         "in N 0|1        input N (1-4) open or closed" & vbLf &
-        "count N VALUE   counter N (1-4)" & vbLf &
-        "tot N VALUE     total N (1-4)" & vbLf &
+        "count N VALUE   counter N (1-4), in pulses" & vbLf &
+        "tot N VALUE     total N (1-4), in pulses" & vbLf &
         "temp DEGREES    temperature of the sensor, e.g. 21.5" & vbLf &
         "set REG VALUE   any register (0-800)" & vbLf &
         "print [FROM TO] registers (the non-zero ones when no range is given) and the phonebook" & vbLf &

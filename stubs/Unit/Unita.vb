@@ -30,6 +30,9 @@ Public Class Unita
         reg(1) = 2411                ' firmware version
         reg(238) = 4 + 512           ' registered on the network, SIM present
         reg(261) = 5                 ' signal, 0-7
+        For r As Integer = 269 To 272
+            reg(r) = 1               ' pulse weights
+        Next
         reg(276) = POSTI * 256       ' phonebook capacity in the high byte
         Array.Copy(reg, tenuti, NREG)
     End Sub
@@ -84,16 +87,14 @@ Public Class Unita
                 Dim bit As Integer = If((c And 1) = 0, 1, 2)
                 reg(242) = If((c And &H10) = 0, reg(242) And Not bit, reg(242) Or bit)
                 fatto = "OUT" & (c And 1) + 1 & If((c And &H10) = 0, " open", " closed")
-            Case &HFF54 To &HFF57
+            Case &HFF54 To &HFF5B
+                ' Counters 1-4 from 115-122, totals 1-4 from 123-130: the value as the wizard
+                ' shows it, times 10^decimals; the unit keeps pulses, each worth the pulse weight
+                ' of its channel (269-272, in the same unit).
                 Dim k As Integer = c - &HFF54
-                reg(243 + 2 * k) = reg(115 + 2 * k)
-                reg(244 + 2 * k) = reg(116 + 2 * k)
-                fatto = "counter " & k + 1 & " set to " & (reg(243 + 2 * k) * 65536L + reg(244 + 2 * k))
-            Case &HFF58 To &HFF5B
-                Dim k As Integer = c - &HFF58
-                reg(251 + 2 * k) = reg(123 + 2 * k)
-                reg(252 + 2 * k) = reg(124 + 2 * k)
-                fatto = "total " & k + 1 & " set to " & (reg(251 + 2 * k) * 65536L + reg(252 + 2 * k))
+                Dim impulsi As Long = CLng(Math.Round((reg(115 + 2 * k) * 65536L + reg(116 + 2 * k)) / Math.Max(1, reg(269 + (k Mod 4)))))
+                Conteggio(243, k + 1, impulsi)
+                fatto = If(k < 4, "counter " & k + 1, "total " & k - 3) & " set to " & impulsi & " pulses"
             Case 0
                 taratura = ConSegno(reg(237))
                 fatto = "temperature offset " & taratura & " hundredths"
