@@ -1,6 +1,6 @@
 ''' <summary>
-''' A way of answering on the line (part of the unit stand-in, see Unita.vb): Modbus RTU here;
-''' a bootloader would be another one in a file of its own, put in Linea.Modo by its command.
+''' A way of answering on the line (part of the unit stand-in, see Unita.vb): Modbus RTU
+''' (ModbusRtu.vb) or the bootloader (Bootloader.vb), which its command puts in Linea.Modo.
 ''' </summary>
 Public Interface IModo
     ''' <summary>

@@ -12,6 +12,7 @@ Module Programma
 
     Private ReadOnly unita As New Unita()
     Private dump As String
+    Private bootloader As Bootloader
     Private salvata As Integer = -1
 
     Private Const AIUTO As String =
@@ -21,6 +22,7 @@ Module Programma
         "temp DEGREES    temperature of the sensor, e.g. 21.5" & vbLf &
         "set REG VALUE   any register (0-800)" & vbLf &
         "print [FROM TO] registers (the non-zero ones when no range is given) and the phonebook" & vbLf &
+        "flash FILE      writes the bootloader's 64 KiB of flash to FILE" & vbLf &
         "quit"
 
     Function Main(ByVal args() As String) As Integer
@@ -32,6 +34,7 @@ Module Programma
         IO.File.Delete(args(0) & ".cmd")
         Dim linea As New Linea(args(0), New ModbusRtu(unita), unita)
         AddHandler linea.Trattato, AddressOf Salva
+        bootloader = New Bootloader(unita, linea)
         Salva()
         linea.Avvia()
         Dim sorvegliante As New Thread(Sub() Sorveglia(args(0) & ".cmd"))
@@ -77,6 +80,8 @@ Module Programma
                         unita.Temperatura(CInt(Decimal.Parse(p(1), CultureInfo.InvariantCulture) * 100))
                     Case "set"
                         unita.Scrivi(Integer.Parse(p(1)), Integer.Parse(p(2)))
+                    Case "flash"
+                        bootloader.Salva(p(1))
                     Case "print"
                         If p.Length = 3 Then
                             Console.Write(unita.Elenco(Integer.Parse(p(1)), Integer.Parse(p(2)), True))

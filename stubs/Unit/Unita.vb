@@ -24,6 +24,8 @@ Public Class Unita
 
     ''' <summary>Goes up at every change, so that a dump is written only when something changed.</summary>
     Public Versione As Integer
+    ''' <summary>Raised by command 0xA55A: the unit restarts into its bootloader (Bootloader.vb).</summary>
+    Public Event Bootloader()
 
     Public Sub New()
         reg(0) = &H4000              ' the high byte 0x40 names this kind of unit
@@ -104,6 +106,9 @@ Public Class Unita
             Case &HFF34
                 Array.Clear(rubrica, 0, POSTI)
                 fatto = "phonebook emptied"
+            Case &HA55A
+                RaiseEvent Bootloader()
+                fatto = "restart into the bootloader"
             Case Else
                 fatto = "not a command of this unit"
         End Select
