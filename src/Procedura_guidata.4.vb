@@ -126,6 +126,8 @@ Partial Public Class Procedura_guidata
                 If serialCommProc.CheckBL Then
                     Select Case retrieveInfo()
                         Case 1
+                            ' retrieveInfo closed the port
+                            serialCommProc.PortOpen()
                             serialCommProc.SendResetMCU()
                             ' Gives the micro 1 s to restart from the bootloader into the
                             ' application before Modbus is tried again.
@@ -400,13 +402,25 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub Timer6_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer6.Tick
+        Dim prev As UInteger
         If serialCommProc.getDeletedAllPages = True Then
             doneDelete(True)
         Else
+            prev = deletingReg
             deletingReg = serialCommProc.getdeletingRegister
             ' Erase phase fills only the first 30 percent of the bar, leaving 70 for writing. A
             ' register of 64 shows 64*30/128 = 15, and 128 shows 30.
             barUpdate.Value = CDbl(deletingReg) * 30 / 128
+            ' Stall detection as in Timer3: six ticks without a new page erased end the erase as
+            ' failed.
+            If deletingReg = prev Then
+                counter += 1
+                If counter = 6 Then
+                    doneDelete(False)
+                End If
+            Else
+                counter = 0
+            End If
         End If
     End Sub
 
@@ -418,6 +432,7 @@ Partial Public Class Procedura_guidata
             Case True
                 Label332.Visible = False
                 Label329.Visible = True
+                counter = 0
                 Timer3.Start()
                 serialCommProc.PortOpen()
                 Timer5.Start()
@@ -437,6 +452,7 @@ Partial Public Class Procedura_guidata
                 End If
                 Timer5.Stop()
                 serialCommProc.portClose()
+                Me.btnSelectFWUpdate.Enabled = True
                 visualizzaMsg(My.Resources.UpdateFail)
                 txtFWVersion.Text = My.Resources.FWAssente
         End Select
@@ -457,7 +473,7 @@ Partial Public Class Procedura_guidata
             End If
             ' Stall detection: six consecutive Timer3 ticks with the bar unchanged abort the
             ' update as failed. Any movement resets the count, and the count is zeroed again when
-            ' sending starts.
+            ' writing starts.
             If barUpdate.Value = prev Then
                 counter += 1
                 If counter = 6 Then
