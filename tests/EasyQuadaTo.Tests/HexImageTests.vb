@@ -83,7 +83,7 @@ Public Class HexImageTests
     ''' Runs the BackgroundWorker's completion on the form's thread, as the .NET Framework does:
     ''' Mono's own context posts to the first thread that made a control, an earlier test's.
     ''' </summary>
-    Private Class Contesto
+    Friend Class Contesto
         Inherits SynchronizationContext
         Private ReadOnly form As Control
         Public Sub New(ByVal form As Control)

@@ -1,0 +1,183 @@
+Imports System.IO.Ports
+Imports System.Threading
+Imports EasyQuadaTo
+
+''' <summary>
+''' The firmware update from pages 4-5 against the unit simulator's bootloader (stubs/Unit).
+''' Mono's SerialPort never raises DataReceived, on which SerialCommandProcessor waits: where the
+''' unit's answers must be heard, a thread hands them to SerialCommandProcessor's own handler as
+''' the .NET Framework would.
+''' </summary>
+Public Class BootloaderTests
+
+    <Fact>
+    Public Sub UpdateWritesTheHexFileIntoTheUnitsFlash()
+        Dim file As String = Firmware()
+        Dim image As New HexImage()
+        HexFile.Apri(image, file)
+        Using b As New Banco(True)
+            Ui.Run(Sub()
+                       Dim f As Procedura_guidata = Ui.Wizard()
+                       Using r As New Ricevitore(f)
+                           Ui.Clic(f.btnAvanti)
+                           Using d As New Dialoghi()
+                               Ui.Clic(f.btnBootLoader)
+                               Assert.Empty(d.Testi)
+                           End Using
+                           Assert.Equal(4, Ui.Pagina(f))
+                           Assert.Equal("2411", f.txtFWVersion.Text)
+                           Scegli(f, file)
+                           Using d As New Dialoghi()
+                               Ui.Clic(f.btnSendUpdateFw)
+                               Attendi(d, 60)
+                               Assert.Equal({Global.EasyQuadaTo.My.Resources.UpdateWarn, Global.EasyQuadaTo.My.Resources.UpdateOk}, d.Testi)
+                           End Using
+                       End Using
+                       Assert.Equal(1, Ui.Pagina(f))
+                       Assert.Equal("4660", f.txtFWVersion.Text)
+                       f.Dispose()
+                   End Sub)
+            ' Back in the application, which reports the new code word as its version
+            Assert.Equal(4660, b.Registri()(1))
+            Dim memoria() As Byte = Flash()
+            Assert.Equal(HexFile.Bytes(image, &H400, &HFBFE - &H400), memoria.Skip(&H400).Take(&HFBFE - &H400).ToArray())
+            Assert.Equal(New Byte() {&H3D, &HC2}, memoria.Skip(&HFBFE).Take(2).ToArray())
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' A unit left in its bootloader with an application in flash: the search finds it there,
+    ''' restarts it and connects.
+    ''' </summary>
+    <Fact>
+    Public Sub SearchRestartsAUnitFoundInItsBootloader()
+        Using b As New Banco(True)
+            Comando("set 259 " & &HA55A)
+            Ui.Run(Sub()
+                       Dim f As Procedura_guidata = Ui.Wizard()
+                       Using r As New Ricevitore(f)
+                           Ui.Clic(f.btnAvanti)
+                           Using d As New Dialoghi()
+                               Ui.Clic(f.btnRicercaAut)
+                               Assert.Equal({Global.EasyQuadaTo.My.Resources.TrovatoZ}, d.Testi)
+                           End Using
+                       End Using
+                       Assert.Equal(43, Ui.Pagina(f))
+                       Assert.Equal(Global.EasyQuadaTo.My.Resources.StConnesso & "2411", f.txtStato.Text)
+                       Assert.Equal(Banco.Porta, f.cmbModbusCom.SelectedItem)
+                       f.Dispose()
+                   End Sub)
+        End Using
+    End Sub
+
+    ''' <summary>Under Mono as it is: nothing of the unit's is heard once the update started.</summary>
+    <Fact>
+    Public Sub UpdateWithoutAnswerReportsTheFailure()
+        Using b As New Banco(False)
+            Ui.Run(Sub()
+                       Dim f As Procedura_guidata = Ui.Wizard()
+                       ' As gobootloader leaves it once the unit's bootloader answered
+                       Dim p As New SerialCommandProcessor(CType(Ui.Campo(f, "hexImage"), HexImage))
+                       p.PortName = Banco.Porta
+                       Ui.Imposta(f, "serialCommProc", p)
+                       Ui.Imposta(f, "stato", 4)
+                       Ui.Chiama(f, "nuovaTab")
+                       Scegli(f, Firmware())
+                       Using d As New Dialoghi()
+                           Ui.Clic(f.btnSendUpdateFw)
+                           Attendi(d, 30)
+                           Assert.Equal({Global.EasyQuadaTo.My.Resources.UpdateWarn, Global.EasyQuadaTo.My.Resources.UpdateFail}, d.Testi)
+                       End Using
+                       Assert.Equal(1, Ui.Pagina(f))
+                       Assert.Equal(Global.EasyQuadaTo.My.Resources.StNonConnesso, f.txtStato.Text)
+                       ' A file may be picked again for another try
+                       Assert.True(f.btnSelectFWUpdate.Enabled)
+                       f.Dispose()
+                   End Sub)
+        End Using
+    End Sub
+
+    ' ---- helpers ----
+
+    ''' <summary>Picks the firmware file on page 4 and waits until it was read.</summary>
+    Private Shared Sub Scegli(ByVal f As Procedura_guidata, ByVal file As String)
+        Ui.Imposta(f, "openFileDialog1", New OpenFileDialog With {.FileName = file})
+        Using d As New Dialoghi()
+            SynchronizationContext.SetSynchronizationContext(New HexImageTests.Contesto(f))
+            Ui.Clic(f.btnSelectFWUpdate)
+            Dim fine As Date = Date.Now.AddSeconds(10)
+            While Not d.Testi.Contains(Global.EasyQuadaTo.My.Resources.HexSuccess) AndAlso Date.Now < fine
+                Application.DoEvents()
+            End While
+        End Using
+    End Sub
+
+    ''' <summary>Lets the window run until it reported the end of the update.</summary>
+    Private Shared Sub Attendi(ByVal d As Dialoghi, ByVal secondi As Integer)
+        Dim fine As Date = Date.Now.AddSeconds(secondi)
+        While d.Testi.Count < 2 AndAlso Date.Now < fine
+            Application.DoEvents()
+            Thread.Sleep(10)
+        End While
+    End Sub
+
+    ''' <summary>Gives the simulator a command through its watched file.</summary>
+    Private Shared Sub Comando(ByVal riga As String)
+        System.IO.File.WriteAllText(Banco.Capo & ".cmd.new", riga & vbLf)
+        System.IO.File.Move(Banco.Capo & ".cmd.new", Banco.Capo & ".cmd")
+        While System.IO.File.Exists(Banco.Capo & ".cmd")
+            Thread.Sleep(50)
+        End While
+    End Sub
+
+    ''' <summary>The simulator's flash, written by its "flash" command.</summary>
+    Private Shared Function Flash() As Byte()
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".bin")
+        Comando("flash " & file)
+        Dim fine As Date = Date.Now.AddSeconds(10)
+        While Not System.IO.File.Exists(file) AndAlso Date.Now < fine
+            Thread.Sleep(50)
+        End While
+        Return System.IO.File.ReadAllBytes(file)
+    End Function
+
+    ''' <summary>
+    ''' Hands the bytes waiting on the port of the wizard's SerialCommandProcessor to its
+    ''' DataReceived handler, from a thread of its own, as the .NET Framework raises the event.
+    ''' </summary>
+    Private Class Ricevitore
+        Implements IDisposable
+
+        Private ReadOnly form As Procedura_guidata
+        Private fermo As Boolean
+        Private ReadOnly t As Thread
+
+        Public Sub New(ByVal form As Procedura_guidata)
+            Me.form = form
+            t = New Thread(AddressOf Gira)
+            t.IsBackground = True
+            t.Start()
+        End Sub
+
+        Private Sub Gira()
+            While Not fermo
+                Dim p As Object = Ui.Campo(form, "serialCommProc")
+                If p IsNot Nothing Then
+                    Dim porta As SerialPort = CType(Ui.Campo(p, "mSerialPort"), SerialPort)
+                    Try
+                        If porta.IsOpen AndAlso porta.BytesToRead > 0 Then Ui.Chiama(p, "SerialPort_DataReceived", porta, Nothing)
+                    Catch ex As Exception
+                        ' The port was closed meanwhile
+                    End Try
+                End If
+                Thread.Sleep(1)
+            End While
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            fermo = True
+            t.Join()
+        End Sub
+    End Class
+
+End Class
