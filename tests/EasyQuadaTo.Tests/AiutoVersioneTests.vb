@@ -5,15 +5,6 @@ Imports EasyQuadaTo
 ''' <summary>The Help menu and the update check of the Help menu.</summary>
 Public Class AiutoVersioneTests
 
-    ''' <summary>Runs DoEvents until the condition holds, for 5 s at most.</summary>
-    Private Shared Sub Attendi(ByVal condizione As Func(Of Boolean))
-        For i As Integer = 1 To 100
-            Application.DoEvents()
-            If condizione() Then Return
-            Thread.Sleep(50)
-        Next
-    End Sub
-
     <Fact>
     Public Sub HelpHandsTheHelpFileToTheViewerAndSaysWhenItCannotOpenIt()
         ' A stand-in xdg-open first on PATH records the file it is given and exits with the code
@@ -31,7 +22,7 @@ Public Class AiutoVersioneTests
                        Using d As New Dialoghi()
                            File.WriteAllText(Path.Combine(dir, "codice"), "0")
                            f.HelpToolStripMenuItem1.PerformClick()
-                           Attendi(Function() File.Exists(aperto))
+                           Ui.Attendi(Function() File.Exists(aperto), 5)
                            Thread.Sleep(300)
                            Application.DoEvents()
                            Assert.True(File.Exists(help))
@@ -40,7 +31,7 @@ Public Class AiutoVersioneTests
 
                            File.WriteAllText(Path.Combine(dir, "codice"), "3")
                            f.btnHelp.PerformClick()
-                           Attendi(Function() d.Testi.Count > 0)
+                           Ui.Attendi(Function() d.Testi.Count > 0, 5)
                            Assert.Equal({Global.EasyQuadaTo.My.Resources.HelpNonAperto & help}, d.Testi)
                        End Using
                        f.Dispose()

@@ -29,7 +29,7 @@ Public Class BootloaderTests
                            Scegli(f, file)
                            Using d As New Dialoghi()
                                Ui.Clic(f.btnSendUpdateFw)
-                               Attendi(d, 60)
+                               Ui.Attendi(Function() d.Testi.Count >= 2, 60)
                                Assert.Equal({Global.EasyQuadaTo.My.Resources.UpdateWarn, Global.EasyQuadaTo.My.Resources.UpdateOk}, d.Testi)
                            End Using
                        End Using
@@ -52,7 +52,7 @@ Public Class BootloaderTests
     <Fact>
     Public Sub SearchRestartsAUnitFoundInItsBootloader()
         Using b As New Banco(True)
-            Comando("set 259 " & &HA55A)
+            Banco.Comandi("set 259 " & &HA55A)
             Ui.Run(Sub()
                        Dim f As Procedura_guidata = Ui.Wizard()
                        Using r As New Ricevitore(f)
@@ -85,7 +85,7 @@ Public Class BootloaderTests
                        Scegli(f, Firmware())
                        Using d As New Dialoghi()
                            Ui.Clic(f.btnSendUpdateFw)
-                           Attendi(d, 30)
+                           Ui.Attendi(Function() d.Testi.Count >= 2, 30)
                            Assert.Equal({Global.EasyQuadaTo.My.Resources.UpdateWarn, Global.EasyQuadaTo.My.Resources.UpdateFail}, d.Testi)
                        End Using
                        Assert.Equal(1, Ui.Pagina(f))
@@ -105,35 +105,14 @@ Public Class BootloaderTests
         Using d As New Dialoghi()
             SynchronizationContext.SetSynchronizationContext(New HexImageTests.Contesto(f))
             Ui.Clic(f.btnSelectFWUpdate)
-            Dim fine As Date = Date.Now.AddSeconds(10)
-            While Not d.Testi.Contains(Global.EasyQuadaTo.My.Resources.HexSuccess) AndAlso Date.Now < fine
-                Application.DoEvents()
-            End While
+            Ui.Attendi(Function() d.Testi.Contains(Global.EasyQuadaTo.My.Resources.HexSuccess))
         End Using
-    End Sub
-
-    ''' <summary>Lets the window run until it reported the end of the update.</summary>
-    Private Shared Sub Attendi(ByVal d As Dialoghi, ByVal secondi As Integer)
-        Dim fine As Date = Date.Now.AddSeconds(secondi)
-        While d.Testi.Count < 2 AndAlso Date.Now < fine
-            Application.DoEvents()
-            Thread.Sleep(10)
-        End While
-    End Sub
-
-    ''' <summary>Gives the simulator a command through its watched file.</summary>
-    Private Shared Sub Comando(ByVal riga As String)
-        System.IO.File.WriteAllText(Banco.Capo & ".cmd.new", riga & vbLf)
-        System.IO.File.Move(Banco.Capo & ".cmd.new", Banco.Capo & ".cmd")
-        While System.IO.File.Exists(Banco.Capo & ".cmd")
-            Thread.Sleep(50)
-        End While
     End Sub
 
     ''' <summary>The simulator's flash, written by its "flash" command.</summary>
     Private Shared Function Flash() As Byte()
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".bin")
-        Comando("flash " & file)
+        Banco.Comandi("flash " & file)
         Dim fine As Date = Date.Now.AddSeconds(10)
         While Not System.IO.File.Exists(file) AndAlso Date.Now < fine
             Thread.Sleep(50)

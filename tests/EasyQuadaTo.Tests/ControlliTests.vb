@@ -244,6 +244,18 @@ Public Class Banco
         End Get
     End Property
 
+    ''' <summary>Commands for the simulator, through its watched file; returns when it took them.</summary>
+    Public Shared Sub Comandi(ByVal ParamArray righe() As String)
+        Dim file As String = Capo & ".cmd"
+        IO.File.WriteAllLines(file & ".new", righe)
+        IO.File.Move(file & ".new", file)
+        Dim fine As DateTime = DateTime.Now.AddSeconds(10)
+        While IO.File.Exists(file)
+            If DateTime.Now > fine Then Throw New TimeoutException(file)
+            Thread.Sleep(50)
+        End While
+    End Sub
+
     ''' <summary>The simulator's registers as it last wrote them.</summary>
     Public Function Registri() As Dictionary(Of Integer, Integer)
         Dim r As New Dictionary(Of Integer, Integer)

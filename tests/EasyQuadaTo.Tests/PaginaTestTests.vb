@@ -17,14 +17,14 @@ Public Class PaginaTestTests
             Dim inizio As Long = CLng((New DateTime(2024, 2, 29, 13, 5, 7) - New DateTime(2000, 1, 1)).TotalSeconds)
             ' Counter 1 and total 2 on channels 1-2 (267: 2 and 1 decimals, weight 2.50 and 0.5),
             ' counter 4 on channel 4 (weight 3); status bits SMS, credit and SMS/ring error.
-            Comandi("in 1 1", "in 3 1", "count 1 1234", "count 4 70000", "tot 2 99999", "temp -4.3",
+            Banco.Comandi("in 1 1", "in 3 1", "count 1 1234", "count 4 70000", "tot 2 99999", "temp -4.3",
                     "set 267 33281", "set 269 250", "set 270 5", "set 272 3", "set 238 32778",
                     "set 261 6", "set 260 4321", "set 173 " & (inizio >> 16), "set 174 " & (inizio And &HFFFF), "set 259 65296")
             Dim vero As Resources.ResourceManager = Lampade.Metti()
             Try
                 Ui.Run(Sub()
                            Dim f As Procedura_guidata = Apri()
-                           Assert.True(Attendi(Function() f.TextBoxPassword.Text = "4321"))
+                           Assert.True(Ui.Attendi(Function() f.TextBoxPassword.Text = "4321"))
                            Dim r = Risorse.IN_Chiuso
                            Assert.Equal({r, Risorse.IN_Aperto, r, Risorse.IN_Aperto}, {f.TextBoxIN1.Text, f.TextBoxIN2.Text, f.TextBoxIN3.Text, f.TextBoxIN4.Text})
                            Assert.Equal({Risorse.OUT_Aperto, Risorse.OUT_Aperto}, {f.TextBoxOUT1.Text, f.TextBoxOUT2.Text})
@@ -36,8 +36,8 @@ Public Class PaginaTestTests
                                         {f.PictureBoxLedRing, f.PictureBoxLedSMS, f.PictureBoxLedRegistrazione, f.PictureBoxLedCredit, f.PictureBoxSim, f.PictureBoxNoGSM, f.PictureBoxLedSMSRINGErr}.Select(Function(p) CStr(p.Image.Tag)).ToArray())
                            Assert.Equal("29/2/2024", f.txtDataTest.Text)
                            Assert.StartsWith("13:5:", f.txtOraTest.Text)
-                           Comandi("in 2 1", "count 3 7", "temp 30", "set 238 516")
-                           Assert.True(Attendi(Function() f.TextBoxIN2.Text = r, 5))
+                           Banco.Comandi("in 2 1", "count 3 7", "temp 30", "set 238 516")
+                           Assert.True(Ui.Attendi(Function() f.TextBoxIN2.Text = r, 5))
                            Assert.Equal({"7", "30", "led_acceso", "led_acceso", "led_spento"}, {f.TextBoxCount3.Text, f.TextBoxTemp.Text, CStr(f.PictureBoxLedRegistrazione.Image.Tag), CStr(f.PictureBoxSim.Image.Tag), CStr(f.PictureBoxLedSMS.Image.Tag)})
                            f.Dispose()
                        End Sub)
@@ -53,7 +53,7 @@ Public Class PaginaTestTests
             Ui.Run(Sub()
                        Dim f As Procedura_guidata = Apri()
                        Dim chiuso As String = Risorse.OUT_Chiuso
-                       Assert.True(Attendi(Function() f.TextBoxOUT1.Text = Risorse.OUT_Aperto))
+                       Assert.True(Ui.Attendi(Function() f.TextBoxOUT1.Text = Risorse.OUT_Aperto))
                        For Each passo In {Tuple.Create(f.ButtonOpenCloseOUT1, f.TextBoxOUT1, 1, chiuso),
                                           Tuple.Create(f.ButtonOpenCloseOUT2, f.TextBoxOUT2, 3, chiuso),
                                           Tuple.Create(f.ButtonOpenCloseOUT1, f.TextBoxOUT1, 2, Risorse.OUT_Aperto)}
@@ -62,7 +62,7 @@ Public Class PaginaTestTests
                                Assert.Equal({Risorse.OperazioneEseguita}, d.Testi)
                            End Using
                            Assert.Equal(passo.Item3, b.Registri()(242))
-                           Assert.True(Attendi(Function() passo.Item2.Text = passo.Item4))
+                           Assert.True(Ui.Attendi(Function() passo.Item2.Text = passo.Item4))
                        Next
                        f.Dispose()
                    End Sub)
@@ -76,7 +76,7 @@ Public Class PaginaTestTests
     <Fact>
     Public Sub CountersAndTotalsTakeTheValueTyped()
         Using b As New Banco(True)
-            Comandi("set 267 513", "set 268 3", "set 269 250", "set 270 5", "set 272 2000",
+            Banco.Comandi("set 267 513", "set 268 3", "set 269 250", "set 270 5", "set 272 2000",
                     "count 1 1", "count 2 2", "count 3 3", "count 4 4", "tot 1 5", "tot 2 6", "tot 3 7", "tot 4 8")
             Ui.Run(Sub()
                        Dim f As Procedura_guidata = Apri()
@@ -84,14 +84,14 @@ Public Class PaginaTestTests
                                     Tuple.Create(f.ButtonResetCount3, f.TextBoxCount3, 123456D), Tuple.Create(f.ButtonResetCount4, f.TextBoxCount4, 70000D),
                                     Tuple.Create(f.Button16, f.TextBoxTot1, 250D), Tuple.Create(f.Button15, f.TextBoxTot2, 3.5D),
                                     Tuple.Create(f.Button14, f.TextBoxTot3, 65536D), Tuple.Create(f.Button13, f.TextBoxTot4, 2D)}
-                       Assert.True(Attendi(Function() f.TextBoxTot4.Text = "16"))
+                       Assert.True(Ui.Attendi(Function() f.TextBoxTot4.Text = "16"))
                        For Each p In prove
                            Dim prima As String = p.Item2.Text
                            Using v As New NuovoValore(p.Item3)
                                Ui.Clic(p.Item1)
                                Assert.Equal("Current value: " & prima, v.Attuale)
                            End Using
-                           Assert.True(Attendi(Function() p.Item2.Text = CDbl(p.Item3).ToString()), p.Item2.Name & ": " & p.Item2.Text)
+                           Assert.True(Ui.Attendi(Function() p.Item2.Text = CDbl(p.Item3).ToString()), p.Item2.Name & ": " & p.Item2.Text)
                        Next
                        f.Dispose()
                    End Sub)
@@ -102,17 +102,17 @@ Public Class PaginaTestTests
     <Fact>
     Public Sub CalibrationMovesTheShownTemperatureByTheOffset()
         Using b As New Banco(True)
-            Comandi("temp 21")
+            Banco.Comandi("temp 21")
             Ui.Run(Sub()
                        Dim f As Procedura_guidata = Apri()
-                       Assert.True(Attendi(Function() f.TextBoxTemp.Text = "21"))
+                       Assert.True(Ui.Attendi(Function() f.TextBoxTemp.Text = "21"))
                        For Each passo In {Tuple.Create(2D, "23"), Tuple.Create(-5D, "18")}
                            f.NumericTaratura.Value = passo.Item1
                            Using d As New Dialoghi()
                                Ui.Clic(f.ButtonTaraturaTemp)
                                Assert.Equal({Risorse.OperazioneEseguita}, d.Testi)
                            End Using
-                           Assert.True(Attendi(Function() f.TextBoxTemp.Text = passo.Item2), f.TextBoxTemp.Text)
+                           Assert.True(Ui.Attendi(Function() f.TextBoxTemp.Text = passo.Item2), f.TextBoxTemp.Text)
                        Next
                        Assert.Equal(65536 - 300, b.Registri()(237))
                        f.Dispose()
@@ -130,12 +130,12 @@ Public Class PaginaTestTests
         Using b As New Banco(True)
             Ui.Run(Sub()
                        Dim f As Procedura_guidata = Apri()
-                       Assert.True(Attendi(Function() f.txtDataTest.Text = "1/1/2000"))
+                       Assert.True(Ui.Attendi(Function() f.txtDataTest.Text = "1/1/2000"))
                        Ui.Clic(f.btnSetPcTime)
                        Dim r As Dictionary(Of Integer, Integer) = b.Registri()
                        Dim unita As DateTime = New DateTime(2000, 1, 1).AddSeconds(r(175) * 65536L + r(176))
                        Assert.InRange((Now - unita).TotalSeconds, -1, 3)
-                       Assert.True(Attendi(Function() f.txtDataTest.Text = Now.Day & "/" & Now.Month & "/" & Now.Year))
+                       Assert.True(Ui.Attendi(Function() f.txtDataTest.Text = Now.Day & "/" & Now.Month & "/" & Now.Year))
                        Dim tabs() As TabPage = CType(Ui.Campo(f, "tabs"), TabPage())
                        Ui.Imposta(f, "stato", Array.FindIndex(tabs, Function(p) p.Contains(f.ButtonAggiornaDataOra)))
                        Ui.Chiama(f, "nuovaTab")
@@ -168,29 +168,6 @@ Public Class PaginaTestTests
         Assert.Equal(8, Ui.Pagina(f))
         Return f
     End Function
-
-    ''' <summary>Runs the message loop (so that Timer4 ticks) until cond holds; False after s seconds.</summary>
-    Private Shared Function Attendi(ByVal cond As Func(Of Boolean), Optional ByVal s As Integer = 10) As Boolean
-        Dim fine As DateTime = DateTime.Now.AddSeconds(s)
-        Do
-            Application.DoEvents()
-            If cond() Then Return True
-            Thread.Sleep(20)
-        Loop While DateTime.Now < fine
-        Return False
-    End Function
-
-    ''' <summary>Commands for the simulator, through its watched file; returns when it took them.</summary>
-    Private Shared Sub Comandi(ByVal ParamArray righe() As String)
-        Dim file As String = Banco.Capo & ".cmd"
-        IO.File.WriteAllLines(file & ".new", righe)
-        IO.File.Move(file & ".new", file)
-        Dim fine As DateTime = DateTime.Now.AddSeconds(10)
-        While IO.File.Exists(file)
-            If DateTime.Now > fine Then Throw New TimeoutException(file)
-            Thread.Sleep(50)
-        End While
-    End Sub
 
     ''' <summary>Types a value into frmSetContatore and confirms it; Attuale keeps the value it showed.</summary>
     Private Class NuovoValore

@@ -139,7 +139,7 @@ Public Class RubricaTests
                        Dim f As Procedura_guidata = Pagina33(True)
                        Ui.Clic(f.btnLeggiTuttaRubrica)
                        Assert.Equal(Elenco("1", "+390111111111"), f.txtContenutoRubrica.Text)
-                       Comandi("quit")
+                       Banco.Comandi("quit")
                        Thread.Sleep(500)
                        Using d As New Dialoghi()
                            Ui.Clic(f.btnCancellaRubrica)
@@ -209,19 +209,10 @@ Public Class RubricaTests
             End If
             righe.Add("set 259 65329")
         Next
-        Comandi(righe.ToArray())
+        Banco.Comandi(righe.ToArray())
         Dim fine As DateTime = DateTime.Now.AddSeconds(10)
         While Rubrica().Length <> voci.Count(Function(v) Not v.StartsWith("-")) - voci.Count(Function(v) v.StartsWith("-"))
             If DateTime.Now > fine Then Throw New TimeoutException("phonebook of the simulator")
-            Thread.Sleep(50)
-        End While
-    End Sub
-
-    ''' <summary>Writes the simulator's command file whole and waits until it was taken.</summary>
-    Private Shared Sub Comandi(ByVal ParamArray righe() As String)
-        IO.File.WriteAllLines(Banco.Capo & ".tmp", righe)
-        IO.File.Move(Banco.Capo & ".tmp", Banco.Capo & ".cmd")
-        While IO.File.Exists(Banco.Capo & ".cmd")
             Thread.Sleep(50)
         End While
     End Sub

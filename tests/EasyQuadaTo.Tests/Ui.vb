@@ -56,6 +56,17 @@ Public Module Ui
         Return Array.IndexOf(tabs, f.Tab.TabPages(0))
     End Function
 
+    ''' <summary>Runs the message loop until cond holds; False after s seconds.</summary>
+    Public Function Attendi(ByVal cond As Func(Of Boolean), Optional ByVal s As Integer = 10) As Boolean
+        Dim fine As DateTime = DateTime.Now.AddSeconds(s)
+        Do
+            Application.DoEvents()
+            If cond() Then Return True
+            Thread.Sleep(20)
+        Loop While DateTime.Now < fine
+        Return False
+    End Function
+
     Public Sub Clic(ByVal b As Button)
         b.PerformClick()
         Application.DoEvents()
