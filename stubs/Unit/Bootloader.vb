@@ -48,8 +48,9 @@ Public Class Bootloader
         linea.Modo = Me
     End Sub
 
-    Public Shared Function Crc(ByVal b As IEnumerable(Of Byte)) As Integer
-        Dim c As Integer = 0
+    ''' <summary>CRC-16 with polynomial 0xA001 (reflected 0x8005): seed 0 for the bootloader, 0xFFFF for Modbus.</summary>
+    Public Shared Function Crc(ByVal b As IEnumerable(Of Byte), Optional ByVal seme As Integer = 0) As Integer
+        Dim c As Integer = seme
         For Each x As Byte In b
             c = c Xor x
             For k As Integer = 1 To 8

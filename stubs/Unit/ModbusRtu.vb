@@ -16,14 +16,7 @@ Public Class ModbusRtu
     End Sub
 
     Public Shared Function Crc(ByVal b() As Byte, ByVal n As Integer) As Integer
-        Dim c As Integer = &HFFFF
-        For i As Integer = 0 To n - 1
-            c = c Xor b(i)
-            For k As Integer = 1 To 8
-                c = If((c And 1) <> 0, (c >> 1) Xor &HA001, c >> 1)
-            Next
-        Next
-        Return c
+        Return Bootloader.Crc(b.Take(n), &HFFFF)
     End Function
 
     Public Function Tratta(ByVal dati As List(Of Byte), ByRef risposta As Byte()) As Integer Implements IModo.Tratta
