@@ -241,6 +241,25 @@ Public Class SerialCommandProcessor
 
         ' Add an event handler to trap received data events
         AddHandler mSerialPort.DataReceived, AddressOf SerialPort_DataReceived
+        ' Mono's SerialPort never raises DataReceived: there a background thread polls the port and
+        ' calls the handler, one call at a time, while the UI thread sleeps waiting for the reply.
+        If Type.GetType("Mono.Runtime") IsNot Nothing Then
+            Dim poll As New Threading.Thread(AddressOf _pollSerialPort)
+            poll.IsBackground = True
+            poll.Start()
+        End If
+    End Sub
+
+    ' Raises the DataReceived handler under Mono while bytes wait on the open port (see New)
+    Private Sub _pollSerialPort()
+        Do
+            Try
+                If mSerialPort.IsOpen AndAlso mSerialPort.BytesToRead > 0 Then SerialPort_DataReceived(mSerialPort, Nothing)
+            Catch ex As Exception
+                ' The port was closed meanwhile
+            End Try
+            Threading.Thread.Sleep(1)
+        Loop
     End Sub
 
     ' Public properties

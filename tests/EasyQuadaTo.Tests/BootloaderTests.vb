@@ -1,12 +1,8 @@
-Imports System.IO.Ports
 Imports System.Threading
 Imports EasyQuadaTo
 
 ''' <summary>
 ''' The firmware update from pages 4-5 against the unit simulator's bootloader (stubs/Unit).
-''' Mono's SerialPort never raises DataReceived, on which SerialCommandProcessor waits: where the
-''' unit's answers must be heard, a thread hands them to SerialCommandProcessor's own handler as
-''' the .NET Framework would.
 ''' </summary>
 Public Class BootloaderTests
 
@@ -18,20 +14,18 @@ Public Class BootloaderTests
         Using b As New Banco(True)
             Ui.Run(Sub()
                        Dim f As Procedura_guidata = Ui.Wizard()
-                       Using r As New Ricevitore(f)
-                           Ui.Clic(f.btnAvanti)
-                           Using d As New Dialoghi()
-                               Ui.Clic(f.btnBootLoader)
-                               Assert.Empty(d.Testi)
-                           End Using
-                           Assert.Equal(4, Ui.Pagina(f))
-                           Assert.Equal("2411", f.txtFWVersion.Text)
-                           Scegli(f, file)
-                           Using d As New Dialoghi()
-                               Ui.Clic(f.btnSendUpdateFw)
-                               Ui.Attendi(Function() d.Testi.Count >= 2, 60)
-                               Assert.Equal({Global.EasyQuadaTo.My.Resources.UpdateWarn, Global.EasyQuadaTo.My.Resources.UpdateOk}, d.Testi)
-                           End Using
+                       Ui.Clic(f.btnAvanti)
+                       Using d As New Dialoghi()
+                           Ui.Clic(f.btnBootLoader)
+                           Assert.Empty(d.Testi)
+                       End Using
+                       Assert.Equal(4, Ui.Pagina(f))
+                       Assert.Equal("2411", f.txtFWVersion.Text)
+                       Scegli(f, file)
+                       Using d As New Dialoghi()
+                           Ui.Clic(f.btnSendUpdateFw)
+                           Ui.Attendi(Function() d.Testi.Count >= 2, 60)
+                           Assert.Equal({Global.EasyQuadaTo.My.Resources.UpdateWarn, Global.EasyQuadaTo.My.Resources.UpdateOk}, d.Testi)
                        End Using
                        Assert.Equal(1, Ui.Pagina(f))
                        Assert.Equal("4660", f.txtFWVersion.Text)
@@ -55,12 +49,10 @@ Public Class BootloaderTests
             Banco.Comandi("set 259 " & &HA55A)
             Ui.Run(Sub()
                        Dim f As Procedura_guidata = Ui.Wizard()
-                       Using r As New Ricevitore(f)
-                           Ui.Clic(f.btnAvanti)
-                           Using d As New Dialoghi()
-                               Ui.Clic(f.btnRicercaAut)
-                               Assert.Equal({Global.EasyQuadaTo.My.Resources.TrovatoZ}, d.Testi)
-                           End Using
+                       Ui.Clic(f.btnAvanti)
+                       Using d As New Dialoghi()
+                           Ui.Clic(f.btnRicercaAut)
+                           Assert.Equal({Global.EasyQuadaTo.My.Resources.TrovatoZ}, d.Testi)
                        End Using
                        Assert.Equal(43, Ui.Pagina(f))
                        Assert.Equal(Global.EasyQuadaTo.My.Resources.StConnesso & "2411", f.txtStato.Text)
@@ -70,7 +62,7 @@ Public Class BootloaderTests
         End Using
     End Sub
 
-    ''' <summary>Under Mono as it is: nothing of the unit's is heard once the update started.</summary>
+    ''' <summary>No unit on the line: nothing answers once the update started.</summary>
     <Fact>
     Public Sub UpdateWithoutAnswerReportsTheFailure()
         Using b As New Banco(False)
@@ -119,44 +111,5 @@ Public Class BootloaderTests
         End While
         Return System.IO.File.ReadAllBytes(file)
     End Function
-
-    ''' <summary>
-    ''' Hands the bytes waiting on the port of the wizard's SerialCommandProcessor to its
-    ''' DataReceived handler, from a thread of its own, as the .NET Framework raises the event.
-    ''' </summary>
-    Private Class Ricevitore
-        Implements IDisposable
-
-        Private ReadOnly form As Procedura_guidata
-        Private fermo As Boolean
-        Private ReadOnly t As Thread
-
-        Public Sub New(ByVal form As Procedura_guidata)
-            Me.form = form
-            t = New Thread(AddressOf Gira)
-            t.IsBackground = True
-            t.Start()
-        End Sub
-
-        Private Sub Gira()
-            While Not fermo
-                Dim p As Object = Ui.Campo(form, "serialCommProc")
-                If p IsNot Nothing Then
-                    Dim porta As SerialPort = CType(Ui.Campo(p, "mSerialPort"), SerialPort)
-                    Try
-                        If porta.IsOpen AndAlso porta.BytesToRead > 0 Then Ui.Chiama(p, "SerialPort_DataReceived", porta, Nothing)
-                    Catch ex As Exception
-                        ' The port was closed meanwhile
-                    End Try
-                End If
-                Thread.Sleep(1)
-            End While
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            fermo = True
-            t.Join()
-        End Sub
-    End Class
 
 End Class
