@@ -36,6 +36,13 @@ Public Class Unita
             reg(r) = 1               ' pulse weights
         Next
         reg(276) = POSTI * 256       ' phonebook capacity in the high byte
+        ' The factory configuration, as sending the advanced type's defaults writes it, where the
+        ' wizard's controls refuse 0: the output pulse times, the ring length and the mains
+        ' alarm's delay.
+        reg(152) = 2
+        reg(153) = 2
+        reg(155) = 11
+        reg(162) = 2
         Array.Copy(reg, tenuti, NREG)
     End Sub
 

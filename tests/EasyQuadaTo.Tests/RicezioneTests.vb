@@ -153,6 +153,17 @@ Public Class RicezioneTests
         Return f
     End Function
 
+    ''' <summary>A wizard that read the unit through page 6's "read from the unit", with no error.</summary>
+    Private Shared Function Letto() As Procedura_guidata
+        Dim f As Procedura_guidata = Wizard()
+        Using d As New Dialoghi()
+            Ui.Clic(f.btnLoadStrum)
+            Assert.Empty(d.Testi)
+        End Using
+        Assert.Equal(7, Ui.Pagina(f))
+        Return f
+    End Function
+
     ''' <summary>
     ''' Sends the configuration from one wizard, reads it into a second one through page 6's
     ''' "read from the unit" and compares every control.
@@ -166,12 +177,7 @@ Public Class RicezioneTests
                    Next
                    Assert.True(f1.sendModbus(f1.pBar1, False))
                    f1.Dispose()
-                   Dim f2 As Procedura_guidata = Wizard()
-                   Using d As New Dialoghi()
-                       Ui.Clic(f2.btnLoadStrum)
-                       Assert.Empty(d.Testi)
-                   End Using
-                   Assert.Equal(7, Ui.Pagina(f2))
+                   Dim f2 As Procedura_guidata = Letto()
                    For Each p As Object() In conf
                        Assert.True(Object.Equals(Convert.ChangeType(p(1), Leggi(f2, p(0)).GetType()), Leggi(f2, p(0))),
                                    String.Format("{0}: sent {1}, read {2}", p(0), p(1), Leggi(f2, p(0))))
@@ -183,6 +189,12 @@ Public Class RicezioneTests
     <Fact>
     Public Sub ConfigurationSentIsReadBackIntoEveryPage()
         Using b As New Banco(True)
+            ' A fresh unit holds its factory configuration, inside the bounds of every control
+            Ui.Run(Sub()
+                       Dim f As Procedura_guidata = Letto()
+                       Assert.Equal(11D, f.NumericUpDownDurataSquillo.Value)
+                       f.Dispose()
+                   End Sub)
             InviaELeggi(0)
         End Using
     End Sub
