@@ -257,12 +257,12 @@ Partial Public Class Procedura_guidata
             If stato = 3 Then
                 stato = 45
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
                 txtStato.Text = My.Resources.StNonConnesso
             ElseIf stato = 45 Then
                 stato = 44
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = False
+                btnAvanti.Enabled = True
                 txtStato.Text = My.Resources.StNonConnesso
             ElseIf stato = 44 Then
                 stato = 43

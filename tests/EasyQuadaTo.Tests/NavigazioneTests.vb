@@ -26,6 +26,18 @@ Public Class NavigazioneTests
                                Assert.True(f.btnAvanti.Enabled, t.ToString() & " Next on " & chain(i))
                            Next
                        Next
+                       ' The Alarm type's opening, as ButtonAntifurto leaves it: 44, 45, 3 and back.
+                       Procedura_guidata.Tipo_applicazione = Procedura_guidata.Applicazione.ANTIFURTO
+                       Ui.Imposta(f, "stato", 44)
+                       f.btnAvanti.Enabled = True
+                       Ui.Clic(f.btnAvanti)
+                       Ui.Clic(f.btnAvanti)
+                       Assert.Equal(3, Ui.Pagina(f))
+                       For Each pagina As Integer In {45, 44}
+                           Ui.Clic(f.btnIndietro)
+                           Assert.Equal(pagina, Ui.Pagina(f))
+                           Assert.True(f.btnAvanti.Enabled, "ANTIFURTO Next on " & pagina)
+                       Next
                    Finally
                        Procedura_guidata.Tipo_applicazione = Procedura_guidata.Applicazione.NESSUNA
                        f.Dispose()
