@@ -17,6 +17,26 @@ Public Class AvvioTests
                End Sub)
     End Sub
 
+    ''' <summary>The start with LANGUAGE=it shows the Italian texts, with LANGUAGE=en the English ones.</summary>
+    <Fact>
+    Public Sub StartShowsTheLanguageOfTheSettingsFile()
+        For Each lingua As String() In {({"it", "Avanti >", "Vuoi chiudere il programma?"}), ({"en", "Next >", "Do you want to close the program?"})}
+            Ui.Run(Sub()
+                       Dim file As String = Ui.Ini()
+                       clsINI.INI_SCRIVI(file, "GENERAL", "LANGUAGE", lingua(0))
+                       Dim f As New Procedura_guidata(file, Global.EasyQuadaTo.My.MyApplication.LeggiLingua(file))
+                       f.Show()
+                       Assert.Equal(lingua(1), f.btnAvanti.Text)
+                       Using d As New Dialoghi(DialogResult.Cancel)
+                           f.ExitToolStripMenuItem.PerformClick()
+                           Application.DoEvents()
+                           Assert.Equal({lingua(2)}, d.Testi)
+                       End Using
+                       f.Dispose()
+                   End Sub)
+        Next
+    End Sub
+
     <Fact>
     Public Sub WizardOpensOnItsFirstPageAndNextBackHomeMoveIt()
         Ui.Run(Sub()
