@@ -47,18 +47,7 @@ Public Class BootloaderTests
     Public Sub SearchRestartsAUnitFoundInItsBootloader()
         Using b As New Banco(True)
             Banco.Comandi("set 259 " & &HA55A)
-            Ui.Run(Sub()
-                       Dim f As Procedura_guidata = Ui.Wizard()
-                       Ui.Clic(f.btnAvanti)
-                       Using d As New Dialoghi()
-                           Ui.Clic(f.btnRicercaAut)
-                           Assert.Equal({Global.EasyQuadaTo.My.Resources.TrovatoZ}, d.Testi)
-                       End Using
-                       Assert.Equal(43, Ui.Pagina(f))
-                       Assert.Equal(Global.EasyQuadaTo.My.Resources.StConnesso & "2411", f.txtStato.Text)
-                       Assert.Equal(Banco.Porta, f.cmbModbusCom.SelectedItem)
-                       f.Dispose()
-                   End Sub)
+            ControlliTests.RicercaTrovaLUnita()
         End Using
     End Sub
 

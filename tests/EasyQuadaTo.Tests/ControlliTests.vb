@@ -10,19 +10,24 @@ Public Class ControlliTests
     <Fact>
     Public Sub AutomaticSearchFindsTheUnitAndGoesToTheApplicationChoice()
         Using b As New Banco(True)
-            Ui.Run(Sub()
-                       Dim f As Procedura_guidata = Ui.Wizard()
-                       Ui.Clic(f.btnAvanti)
-                       Using d As New Dialoghi()
-                           Ui.Clic(f.btnRicercaAut)
-                           Assert.Equal({Global.EasyQuadaTo.My.Resources.TrovatoZ}, d.Testi)
-                       End Using
-                       Assert.Equal(43, Ui.Pagina(f))
-                       Assert.Equal(Global.EasyQuadaTo.My.Resources.StConnesso & "2411", f.txtStato.Text)
-                       Assert.Equal(Banco.Porta, f.cmbModbusCom.SelectedItem)
-                       f.Dispose()
-                   End Sub)
+            RicercaTrovaLUnita()
         End Using
+    End Sub
+
+    ''' <summary>From the first page, the automatic search finds the unit at 2411 and goes to page 43.</summary>
+    Friend Shared Sub RicercaTrovaLUnita()
+        Ui.Run(Sub()
+                   Dim f As Procedura_guidata = Ui.Wizard()
+                   Ui.Clic(f.btnAvanti)
+                   Using d As New Dialoghi()
+                       Ui.Clic(f.btnRicercaAut)
+                       Assert.Equal({Global.EasyQuadaTo.My.Resources.TrovatoZ}, d.Testi)
+                   End Using
+                   Assert.Equal(43, Ui.Pagina(f))
+                   Assert.Equal(Global.EasyQuadaTo.My.Resources.StConnesso & "2411", f.txtStato.Text)
+                   Assert.Equal(Banco.Porta, f.cmbModbusCom.SelectedItem)
+                   f.Dispose()
+               End Sub)
     End Sub
 
     <Fact>
