@@ -87,14 +87,14 @@ Partial Public Class Procedura_guidata
 
         For c = 1 To (nr_reg_ToRead - 1)
             ' A zero byte ends the text before all registers are read.
-            If ((registri_letti(c) And &HFF00) \ 256 = 0) Then Return str_letta
+            If ((registri_letti(c) And &HFF00) \ 256 = 0) Then Exit For
 
             str_letta = str_letta & Chr((registri_letti(c) And &HFF00) \ 256)
 
             If ((registri_letti(c) And &HFF) <> 0) Then
                 str_letta = str_letta & Chr(registri_letti(c) And &HFF)
             Else
-                Return str_letta
+                Exit For
             End If
 
         Next
@@ -104,7 +104,7 @@ Partial Public Class Procedura_guidata
             Return str_letta
         End If
 
-        str_letta.Remove(temp_dim - 1, 1)
+        str_letta = str_letta.Substring(0, temp_dim)
 
         Return str_letta
     End Function
