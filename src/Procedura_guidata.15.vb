@@ -18,6 +18,7 @@ Partial Public Class Procedura_guidata
             Dim i As Integer
             Dim ind As Integer
             ind = cmbModbusCom.SelectedIndex
+            Dim sel As Object = cmbModbusCom.SelectedItem
             COMports = mCom.Get_Serial()
             ' String sorting puts "COM10" before "COM3", so {"COM1","COM10","COM3"} lists as COM3,
             ' COM10, COM1 after the reverse.
@@ -29,10 +30,9 @@ Partial Public Class Procedura_guidata
             Next
 
 
-            ' The previous index is restored by position, not by name, so a port added or removed
-            ' moves the selection. An index beyond the new list throws and is swallowed by the
-            ' Catch, and -1 leaves nothing selected.
-            If COMports.Length > 0 Then cmbModbusCom.SelectedIndex = ind
+            ' The previous port is restored by name, so a port added or removed does not move the
+            ' selection. If that port is gone or nothing was selected, -1 leaves nothing selected.
+            If COMports.Length > 0 Then cmbModbusCom.SelectedIndex = cmbModbusCom.Items.IndexOf(sel)
 
         Catch ex As Exception
 
@@ -400,7 +400,7 @@ Partial Public Class Procedura_guidata
             reg = mRtu.Write_Single_Register(259, 272)
             If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
         End If
-        visualizzaMsg(My.Resources.OperazioneEseguita)
+        If reg.Length > 0 Then visualizzaMsg(My.Resources.OperazioneEseguita)
         Timer4.Start()
     End Sub
     Private Sub ButtonOpenCloseOUT2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonOpenCloseOUT2.Click
@@ -413,7 +413,7 @@ Partial Public Class Procedura_guidata
             reg = mRtu.Write_Single_Register(259, 273)
             If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
         End If
-        visualizzaMsg(My.Resources.OperazioneEseguita)
+        If reg.Length > 0 Then visualizzaMsg(My.Resources.OperazioneEseguita)
         Timer4.Start()
     End Sub
 
@@ -424,91 +424,103 @@ Partial Public Class Procedura_guidata
         ' Timer4 is stopped so its ticks cannot run while the dialog is open and the exchange is
         ' in progress. The port is closed and Timer4 restarted whether the dialog is confirmed or
         ' cancelled.
-        mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
-        val = mRtu.Read_Holding_Registers(267, 1)
-        ' Register 267 carries the decimal count of counter 1 in bits 8-9 and of counter 2 in bits
-        ' 0-1; register 268 does the same for counters 3 and 4. For example, 267 = &H0201 gives
-        ' counter 1 two decimals and counter 2 one.
-        Dim decimals As Integer = (val(0) And 768) / 256
-        Dim frmSetC As New frmSetContatore(TextBoxCount1.Text, decimals)
-        If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            ReDim val(1)
-            ' The new value is scaled by 10^decimals and split into two 16-bit words, high word
-            ' first: 700.00 with 2 decimals gives 70000, so val(0) = 1 and val(1) = 4464. A
-            ' product with a fraction is rounded to a whole number when And converts it.
-            val(0) = ((Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF0000) / 65536
-            val(1) = (Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF
-            ' Each counter takes two consecutive registers: 115-116, 117-118, 119-120 and 121-122
-            ' for counters 1 to 4. Register 259 then gets 65364 to 65367, one value per counter,
-            ' and it must follow the value write.
-            reg = mRtu.Write_Multiple_Register(115, 2, val)
-            If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
-            reg = mRtu.Write_Single_Register(259, 65364)
-            If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
-        End If
-        mCom.Serial_Close()
-        Timer4.Start()
+        Try
+            mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
+            val = mRtu.Read_Holding_Registers(267, 1)
+            ' Register 267 carries the decimal count of counter 1 in bits 8-9 and of counter 2 in bits
+            ' 0-1; register 268 does the same for counters 3 and 4. For example, 267 = &H0201 gives
+            ' counter 1 two decimals and counter 2 one.
+            Dim decimals As Integer = (val(0) And 768) / 256
+            Dim frmSetC As New frmSetContatore(TextBoxCount1.Text, decimals)
+            If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                ReDim val(1)
+                ' The new value is scaled by 10^decimals and split into two 16-bit words, high word
+                ' first: 700.00 with 2 decimals gives 70000, so val(0) = 1 and val(1) = 4464. A
+                ' product with a fraction is rounded to a whole number when And converts it.
+                val(0) = ((Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF0000) / 65536
+                val(1) = (Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF
+                ' Each counter takes two consecutive registers: 115-116, 117-118, 119-120 and 121-122
+                ' for counters 1 to 4. Register 259 then gets 65364 to 65367, one value per counter,
+                ' and it must follow the value write.
+                reg = mRtu.Write_Multiple_Register(115, 2, val)
+                If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
+                reg = mRtu.Write_Single_Register(259, 65364)
+                If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
+            End If
+        Finally
+            mCom.Serial_Close()
+            Timer4.Start()
+        End Try
     End Sub
     Private Sub ButtonResetCount2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonResetCount2.Click
         Dim reg(2) As Byte
         Dim val(1) As Integer
         Timer4.Stop()
-        mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
-        val = mRtu.Read_Holding_Registers(267, 1)
-        Dim decimals As Integer = val(0) And 3
-        Dim frmSetC As New frmSetContatore(TextBoxCount2.Text, decimals)
-        If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            ReDim val(1)
-            val(0) = ((Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF0000) / 65536
-            val(1) = (Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF
-            reg = mRtu.Write_Multiple_Register(117, 2, val)
-            If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
-            reg = mRtu.Write_Single_Register(259, 65365)
-            If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
-        End If
-        mCom.Serial_Close()
-        Timer4.Start()
+        Try
+            mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
+            val = mRtu.Read_Holding_Registers(267, 1)
+            Dim decimals As Integer = val(0) And 3
+            Dim frmSetC As New frmSetContatore(TextBoxCount2.Text, decimals)
+            If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                ReDim val(1)
+                val(0) = ((Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF0000) / 65536
+                val(1) = (Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF
+                reg = mRtu.Write_Multiple_Register(117, 2, val)
+                If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
+                reg = mRtu.Write_Single_Register(259, 65365)
+                If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
+            End If
+        Finally
+            mCom.Serial_Close()
+            Timer4.Start()
+        End Try
 
     End Sub
     Private Sub ButtonResetCount3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonResetCount3.Click
         Dim reg(2) As Byte
         Dim val(1) As Integer
         Timer4.Stop()
-        mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
-        val = mRtu.Read_Holding_Registers(268, 1)
-        Dim decimals As Integer = (val(0) And 768) / 256
-        Dim frmSetC As New frmSetContatore(TextBoxCount3.Text, decimals)
-        If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            ReDim val(1)
-            val(0) = ((Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF0000) / 65536
-            val(1) = (Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF
-            reg = mRtu.Write_Multiple_Register(119, 2, val)
-            If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
-            reg = mRtu.Write_Single_Register(259, 65366)
-            If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
-        End If
-        mCom.Serial_Close()
-        Timer4.Start()
+        Try
+            mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
+            val = mRtu.Read_Holding_Registers(268, 1)
+            Dim decimals As Integer = (val(0) And 768) / 256
+            Dim frmSetC As New frmSetContatore(TextBoxCount3.Text, decimals)
+            If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                ReDim val(1)
+                val(0) = ((Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF0000) / 65536
+                val(1) = (Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF
+                reg = mRtu.Write_Multiple_Register(119, 2, val)
+                If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
+                reg = mRtu.Write_Single_Register(259, 65366)
+                If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
+            End If
+        Finally
+            mCom.Serial_Close()
+            Timer4.Start()
+        End Try
     End Sub
     Private Sub ButtonResetCount4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonResetCount4.Click
         Dim reg(2) As Byte
         Dim val(1) As Integer
         Timer4.Stop()
-        mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
-        val = mRtu.Read_Holding_Registers(268, 1)
-        Dim decimals As Integer = val(0) And 3
-        Dim frmSetC As New frmSetContatore(TextBoxCount4.Text, decimals)
-        If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-            ReDim val(1)
-            val(0) = ((Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF0000) / 65536
-            val(1) = (Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF
-            reg = mRtu.Write_Multiple_Register(121, 2, val)
-            If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
-            reg = mRtu.Write_Single_Register(259, 65367)
-            If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
-        End If
-        mCom.Serial_Close()
-        Timer4.Start()
+        Try
+            mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
+            val = mRtu.Read_Holding_Registers(268, 1)
+            Dim decimals As Integer = val(0) And 3
+            Dim frmSetC As New frmSetContatore(TextBoxCount4.Text, decimals)
+            If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                ReDim val(1)
+                val(0) = ((Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF0000) / 65536
+                val(1) = (Convert.ToDouble(frmSetC.numNewVal.Value) * (10 ^ decimals)) And &HFFFF
+                reg = mRtu.Write_Multiple_Register(121, 2, val)
+                If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
+                reg = mRtu.Write_Single_Register(259, 65367)
+                If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
+            End If
+        Finally
+            mCom.Serial_Close()
+            Timer4.Start()
+        End Try
     End Sub
 
     Private Sub ButtonAggiornaSignal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -516,7 +528,7 @@ Partial Public Class Procedura_guidata
         Timer4.Stop()
         reg = mRtu.Write_Single_Register(259, 51746)
         If reg.Length = 0 Then Me.sendModbusError(Nothing, True)
-        visualizzaMsg(My.Resources.OperazioneEseguita)
+        If reg.Length > 0 Then visualizzaMsg(My.Resources.OperazioneEseguita)
         Timer4.Start()
     End Sub
     Private Sub btnReportSMSfast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReportSMSfast.Click
