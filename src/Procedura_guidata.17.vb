@@ -114,11 +114,11 @@ Partial Public Class Procedura_guidata
 
                 leggiRubricaSim()
                 aggiorna_elenco_numeri()
-                Dim my_writer As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(file, True)
-                For i As Integer = 0 To emptySimNoIndex.Length - 1
-                    If (emptySimNoIndex(i) = 1) Then my_writer.WriteLine(simNumeri(i))
-                Next
-                my_writer.Close()
+                Using my_writer As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(file, True)
+                    For i As Integer = 0 To emptySimNoIndex.Length - 1
+                        If (emptySimNoIndex(i) = 1) Then my_writer.WriteLine(simNumeri(i))
+                    Next
+                End Using
 
                 DratefenGroupBoxRubricaEstesa.Enabled = True
                 visualizzaMsg(My.Resources.RubricaExportSuccess)
@@ -165,22 +165,22 @@ Partial Public Class Procedura_guidata
                     Next i
 
                     Dim file As String = openFileDialog.FileName
-                    Dim my_reader As StreamReader = My.Computer.FileSystem.OpenTextFileReader(file)
-                    Dim p As Object = 0
-                    Dim pippo As String
-                    Do
-                        pippo = my_reader.ReadLine()
-                        ' Blank lines are not skipped: ReadLine returns "" for them, and that is
-                        ' passed to addRubrica. The return value is ignored, so duplicates and
-                        ' rejected numbers do not stop the import. addRubrica reopens and closes
-                        ' the port for every line.
-                        If (Not pippo Is Nothing) Then
-                            addRubrica(pippo)
-                            DratefenGroupBoxRubricaEstesa.Enabled = True
-                            DratefenGroupBoxRubricaEstesa.Enabled = False
-                        End If
-                    Loop While (Not pippo Is Nothing)
-                    my_reader.Close()
+                    Using my_reader As StreamReader = My.Computer.FileSystem.OpenTextFileReader(file)
+                        Dim p As Object = 0
+                        Dim pippo As String
+                        Do
+                            pippo = my_reader.ReadLine()
+                            ' Blank lines are not skipped: ReadLine returns "" for them, and that is
+                            ' passed to addRubrica. The return value is ignored, so duplicates and
+                            ' rejected numbers do not stop the import. addRubrica reopens and closes
+                            ' the port for every line.
+                            If (Not pippo Is Nothing) Then
+                                addRubrica(pippo)
+                                DratefenGroupBoxRubricaEstesa.Enabled = True
+                                DratefenGroupBoxRubricaEstesa.Enabled = False
+                            End If
+                        Loop While (Not pippo Is Nothing)
+                    End Using
                     DratefenGroupBoxRubricaEstesa.Enabled = True
                     visualizzaMsg(My.Resources.RubricaImportSuccess)
                 End If
@@ -262,14 +262,19 @@ Partial Public Class Procedura_guidata
         DratefenGroupBoxRubricaEstesa.Enabled = False
         txtContenutoRubrica.Text = ""
 
-        leggiRubricaSim()
+        Try
+            leggiRubricaSim()
+        Catch ex As Exception
+            erroreRubrica()
+            Return
+        End Try
         aggiorna_elenco_numeri()
         DratefenGroupBoxRubricaEstesa.Enabled = True
 
     End Sub
     ''' <summary>
-    ''' Swallows every exception: on failure the port is closed and the bar reset, and the cache is
-    ''' left partly updated with no message. Callers cannot tell a failed read from a complete one.
+    ''' On any exception the port is closed and the bar reset, and the exception is passed on to the
+    ''' caller, as for a command the device does not answer; the cache may be left partly updated.
     ''' </summary>
     Private Sub leggiRubricaSim()
         Try
@@ -297,14 +302,14 @@ Partial Public Class Procedura_guidata
                 set_selec_in = mRtu.Write_Single_Register(275, z)
 
                 If set_selec_in.Length = 0 Then
-                    erroreRubrica() : Return
+                    Throw New TimeoutException()
                 End If
 
                 'setto CS2 in
                 set_selec_in = mRtu.Write_Single_Register(259, 65328)
 
                 If set_selec_in.Length = 0 Then
-                    erroreRubrica() : Return
+                    Throw New TimeoutException()
                 End If
 
                 'aspetto che il flag si resetti
@@ -312,12 +317,12 @@ Partial Public Class Procedura_guidata
                 select_number_in(0) = 0
                 While Not ((select_number_in(0) And &H8000) = &H8000)
                     select_number_in = mRtu.Read_Holding_Registers(275, 1)
-                    ' Any non-zero read ends the wait, not only one with bit 15 set, so the While
-                    ' test only matters while the register reads zero. There is no delay and no
+                    ' Only a read with bit 15 set ends the wait; the slot number left in the
+                    ' register does not. There is no delay and no
                     ' iteration limit; an empty reply makes the (0) access throw, and the outer
                     ' Catch closes the port.
-                    If (select_number_in(0) And &HFFFFFFFF) Then Exit While
-                    If (select_number_in(0) And &HFFFFFFFF) Then Exit While
+                    If (select_number_in(0) And &H8000) = &H8000 Then Exit While
+                    If (select_number_in(0) And &H8000) = &H8000 Then Exit While
                 End While
 
                 'leggo i numeri
@@ -341,6 +346,7 @@ Partial Public Class Procedura_guidata
         Catch ex As Exception
             mCom.Serial_Close()
             ProgressBar2.Value = 0
+            Throw
         End Try
 
 
@@ -422,7 +428,7 @@ Partial Public Class Procedura_guidata
         Dim select_number_in() As Integer
         ReDim select_number_in(2)
         select_number_in(0) = 0
-        ' Same wait as in leggiRubricaSim: any non-zero read ends it. Each pass sleeps 100 ms and
+        ' Any non-zero read ends this wait. Each pass sleeps 100 ms and
         ' advances the bar by 5 up to 90, with no iteration limit.
         While Not ((select_number_in(0) And &H8000) = &H8000)
             select_number_in = mRtu.Read_Holding_Registers(275, 1)
