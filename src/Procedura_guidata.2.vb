@@ -128,11 +128,12 @@ Partial Class Procedura_guidata
                 ' warning appears in the newly chosen language. The running form stays in the old
                 ' one.
                 tmp = Threading.Thread.CurrentThread.CurrentCulture
+                Dim tmpUI As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentUICulture
                 Threading.Thread.CurrentThread.CurrentCulture = System.Globalization.CultureInfo.CreateSpecificCulture(flang.cult)
                 Threading.Thread.CurrentThread.CurrentUICulture = System.Globalization.CultureInfo.CreateSpecificCulture(flang.cult)
                 Me.visualizzaMsg(My.Resources.avvertimentoRestart)
                 Threading.Thread.CurrentThread.CurrentCulture = tmp
-                Threading.Thread.CurrentThread.CurrentUICulture = tmp
+                Threading.Thread.CurrentThread.CurrentUICulture = tmpUI
 
             Else
 
