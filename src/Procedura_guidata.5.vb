@@ -298,7 +298,7 @@ Partial Public Class Procedura_guidata
             ElseIf stato = 10 Then
                 stato = 3
                 btnIndietro.Enabled = True
-                btnAvanti.Enabled = True
+                btnAvanti.Enabled = False
             ElseIf stato = 50 Then
                 stato = 10
                 btnIndietro.Enabled = True
