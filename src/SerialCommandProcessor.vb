@@ -117,6 +117,7 @@ Public Class SerialCommandProcessor
     Private mOpenCloseButton As Button = Nothing
     Private gotAnswer As Boolean
     Private counter As Integer = 0
+    Private ReadOnly mSyncLock As New Object
 
     ' These members store the parameters associated with the data request
     Private mRequestCommand As Byte = 0
@@ -587,19 +588,21 @@ Public Class SerialCommandProcessor
     Public Sub ResponseTimeoutCheck()
         ' The countdown starts at _RESPONSE_TIMEOUT_CNT for each request and aborts when it
         ' reaches zero. A value of 0 means no request is being timed.
-        If mResponsePending = True Then
-            ' Update communication link alive counter and reset if not responding
-            If mResponseTimeout > 0 Then
-                mResponseTimeout -= 1
-                If mResponseTimeout = 0 Then
-                    If mProgramRunning Then
-                        _abort_program()
-                    Else
-                        _abort_request()
+        SyncLock mSyncLock
+            If mResponsePending = True Then
+                ' Update communication link alive counter and reset if not responding
+                If mResponseTimeout > 0 Then
+                    mResponseTimeout -= 1
+                    If mResponseTimeout = 0 Then
+                        If mProgramRunning Then
+                            _abort_program()
+                        Else
+                            _abort_request()
+                        End If
                     End If
                 End If
             End If
-        End If
+        End SyncLock
     End Sub
 
 #Region "Low Level Serial TX methods"
@@ -610,7 +613,8 @@ Public Class SerialCommandProcessor
 
     ' Method to write data to the serial port
     Private Sub _writeToSerialPort(ByVal numBytes As Integer)
-        ' If the port is closed, nothing is sent and no reply or timeout follows.
+        ' If the port is closed, nothing is sent and no reply or timeout follows, and a running
+        ' program is ended.
         If mSerialPort.IsOpen Then
             Try
                 mSerialPort.Write(mTransmitBuffer, 0, numBytes)
@@ -619,7 +623,10 @@ Public Class SerialCommandProcessor
                 mResponsePending = True
             Catch ex As Exception
                 mResponsePending = False
+                If mProgramRunning Then _abort_program()
             End Try
+        ElseIf mProgramRunning Then
+            _abort_program()
         End If
     End Sub
 
@@ -713,7 +720,7 @@ Public Class SerialCommandProcessor
         mProgramPageBlockIndex = 0
         mProgramPageCRC = 0
 
-        ' Abort any read operations and close and open the port
+        ' Abort any read operations and clear the port input
         If mResponsePending Then
             _abort_request()
         Else
@@ -738,7 +745,7 @@ Public Class SerialCommandProcessor
         mProgramPageBlockIndex = 0
         mProgramPageCRC = 0
 
-        ' Abort any read operations and close and open the port
+        ' Abort any read operations and clear the port input
         If mResponsePending Then
             _abort_request()
         Else
@@ -778,7 +785,7 @@ Public Class SerialCommandProcessor
         mProgramPageBlockIndex = 0
         mProgramPageCRC = 0
 
-        ' Abort any read operations and close and open the port
+        ' Abort any read operations and clear the port input
         If mResponsePending Then
             _abort_request()
         Else
@@ -801,13 +808,15 @@ Public Class SerialCommandProcessor
         mResponseError = False
         mResponsePending = False
 
-        ' Cycle the serial port to reset the connection
-        If mSerialPort.IsOpen Then mSerialPort.Close()
-        ' The port is opened and its input buffer discarded to drop any partial reply, and then it
-        ' is closed again. Afterwards no request is sent until PortOpen is called.
-        mSerialPort.Open()
-        mSerialPort.DiscardInBuffer()
-        mSerialPort.Close()
+        ' The input buffer is discarded to drop any partial reply. The port stays open so that
+        ' the next request can be sent.
+        If mSerialPort.IsOpen Then
+            Try
+                mSerialPort.DiscardInBuffer()
+            Catch ex As Exception
+                ' Nothing to discard if the device is no longer present
+            End Try
+        End If
 
     End Sub
 
@@ -1220,7 +1229,7 @@ Public Class SerialCommandProcessor
             End While
 
             ' If page specified, initialize all page parameters to zero and start programming
-            If pageIndex < 128 AndAlso mHexImage.PageSpecified512(pageIndex) Then
+            If pageIndex < 128 AndAlso mHexImage.PageSpecified512(pageIndex) AndAlso _computePageStartAddrFromPageIndex(pageIndex) <= mProgramEndAddr Then
                 pageAddr = _computePageStartAddrFromPageIndex(pageIndex)
 
                 mProgramStatus = _STS_ERASE_PAGE
@@ -1375,53 +1384,55 @@ Public Class SerialCommandProcessor
     ' Event triggered everytime the serial port receives data
     Private Sub SerialPort_DataReceived(ByVal sender As Object, ByVal e As IO.Ports.SerialDataReceivedEventArgs)
         ' Use a try-catch block to trap for potential communication errors with the serial port
-        Try
-            Dim rxbytes As Integer = mSerialPort.BytesToRead
+        SyncLock mSyncLock
+            Try
+                Dim rxbytes As Integer = mSerialPort.BytesToRead
 
-            ' Check to see if command code is expected or data is expected
-            If mResponseAwaitCommand Then
-                ' Command code is expected. Process data byte only if one or more bytes have been received
-                If rxbytes >= 1 Then
-                    ' Read just one byte and check it for validity
-                    mSerialPort.Read(mReceiveBuffer, 0, 1)
-                    ' Only one byte is taken per event. A byte that is not a known code is
-                    ' dropped. Any further buffered bytes wait for the next DataReceived event
-                    ' before they are examined.
-                    If _validateCommandCode(mReceiveBuffer(0)) Then mResponseAwaitCommand = False
-                End If
-            End If
-
-            ' Either command or data was already received. If command was received, wait for data. If
-            ' the reponse is only a command, do not wait for data
-            rxbytes = mSerialPort.BytesToRead
-            ' Wait while no valid code has arrived, or while fewer bytes are buffered than the
-            ' reply needs. A count of 0 means the reply is only the code byte. Error codes leave
-            ' the count at the 0 that every request sets, so an error reply is processed at once
-            ' with no data read.
-            If mResponseAwaitCommand OrElse (rxbytes < mResponseBytesToReceive AndAlso mResponseBytesToReceive <> 0) Then
-                ' Return and wait until a command is recognized and all data has been received
-            Else
-                ' Command has been received, data bytes is either a zero or one data bytes.
-                If mResponseBytesToReceive > 0 Then
-                    ' Read the one or more data bytes in the buffer
-                    mSerialPort.Read(mReceiveBuffer, 0, mResponseBytesToReceive)
+                ' Check to see if command code is expected or data is expected
+                If mResponseAwaitCommand Then
+                    ' Command code is expected. Process data byte only if one or more bytes have been received
+                    If rxbytes >= 1 Then
+                        ' Read just one byte and check it for validity
+                        mSerialPort.Read(mReceiveBuffer, 0, 1)
+                        ' Only one byte is taken per event. A byte that is not a known code is
+                        ' dropped. Any further buffered bytes wait for the next DataReceived event
+                        ' before they are examined.
+                        If _validateCommandCode(mReceiveBuffer(0)) Then mResponseAwaitCommand = False
+                    End If
                 End If
 
-                ' Set the state machine in wait for command mode
-                mResponseAwaitCommand = True
+                ' Either command or data was already received. If command was received, wait for data. If
+                ' the reponse is only a command, do not wait for data
+                rxbytes = mSerialPort.BytesToRead
+                ' Wait while no valid code has arrived, or while fewer bytes are buffered than the
+                ' reply needs. A count of 0 means the reply is only the code byte. Error codes leave
+                ' the count at the 0 that every request sets, so an error reply is processed at once
+                ' with no data read.
+                If mResponseAwaitCommand OrElse (rxbytes < mResponseBytesToReceive AndAlso mResponseBytesToReceive <> 0) Then
+                    ' Return and wait until a command is recognized and all data has been received
+                Else
+                    ' Command has been received, data bytes is either a zero or one data bytes.
+                    If mResponseBytesToReceive > 0 Then
+                        ' Read the one or more data bytes in the buffer
+                        mSerialPort.Read(mReceiveBuffer, 0, mResponseBytesToReceive)
+                    End If
 
-                ' One data bytes in the buffer, process it
-                counter += 1
+                    ' Set the state machine in wait for command mode
+                    mResponseAwaitCommand = True
 
-                ' This runs on the serial port's event thread, so each chained request is written
-                ' from inside this handler.
-                _processCommand()
-            End If
+                    ' One data bytes in the buffer, process it
+                    counter += 1
 
-        Catch ex As Exception
-            ' Not much we can do if an error occurs. Just log it
-            Debug.WriteLine("Error reading from COM port. Original error: " & ex.Message)
-        End Try
+                    ' This runs on the serial port's event thread, so each chained request is written
+                    ' from inside this handler.
+                    _processCommand()
+                End If
+
+            Catch ex As Exception
+                ' Not much we can do if an error occurs. Just log it
+                Debug.WriteLine("Error reading from COM port. Original error: " & ex.Message)
+            End Try
+        End SyncLock
     End Sub
 
     ' Validate queue data. Returns true if the queue contains the command
@@ -1646,10 +1657,15 @@ Public Class SerialCommandProcessor
             mResponsePending = False
             ' Check to see if programming action was aborted
             If mProgramRunning Then
-                ' Firmware image has been written in bootloader.
-                mUpdateAppFW = True
-                ' Declare flash programming completion and return
-                _finish_program()
+                If (mProgramStatus = _STS_WRITE_SIGNATURE) AndAlso (Not mResponseError) Then
+                    ' Firmware image has been written in bootloader.
+                    mUpdateAppFW = True
+                    ' Declare flash programming completion and return
+                    _finish_program()
+                Else
+                    ' Process error (abort operation )
+                    _abort_program()
+                End If
             End If
 
         ElseIf mRequestCommand = CMD_RESET_MCU Then
