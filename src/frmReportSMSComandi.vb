@@ -31,12 +31,12 @@ Public Class frmReportSMScomandi
                 ' Rendered before the file opens, so a failed render never truncates an existing
                 ' file.
                 Dim bytes As [Byte]() = ReportViewer1.LocalReport.Render("PDF", Nothing)
-                Dim fs As New FileStream(saveDialog.FileName, FileMode.Create)
-                fs.Write(bytes, 0, bytes.Length)
-                fs.Close()
+                Using fs As New FileStream(saveDialog.FileName, FileMode.Create)
+                    fs.Write(bytes, 0, bytes.Length)
+                End Using
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
