@@ -29,19 +29,20 @@ Public Class frmReportSMSfast
             If fd.ShowDialog = Windows.Forms.DialogResult.OK Then
                 Dim FilePDF As Byte() = Me.ReportViewer1.LocalReport.Render("PDF")
                 ' FileMode.Create overwrites an existing file of that name.
-                Dim FStream As FileStream = New FileStream(fd.FileName, FileMode.Create)
-                FStream.Write(FilePDF, 0, FilePDF.Length)
-                FStream.Close()
+                Using FStream As FileStream = New FileStream(fd.FileName, FileMode.Create)
+                    FStream.Write(FilePDF, 0, FilePDF.Length)
+                End Using
             End If
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
     Private Sub frmReport_Resize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
-        If SplitContainer1.Height > 40 Then
+        If SplitContainer1.Height - 80 >= SplitContainer1.Panel1MinSize Then
             ' Keeps the button strip 80 pixels tall: a height of 361 puts the splitter at 281.
             SplitContainer1.SplitterDistance = SplitContainer1.Height - 80
-        Else
+        ElseIf SplitContainer1.Height - SplitContainer1.Panel2MinSize - SplitContainer1.SplitterWidth >= 80 Then
             SplitContainer1.SplitterDistance = 80
         End If
         ' Centres the buttons, e.g. (798 - 379) / 2 places them about 209 pixels in.
