@@ -113,18 +113,21 @@ Partial Public Class Procedura_guidata
         Dim aduTaratura(2) As Integer
         Timer4.Stop()
         ' Timer4 is stopped first so it does not tick between this read and the write-back below.
-        aduTaratura = mRtu.Read_Holding_Registers(237, 1)
-        If aduTaratura.Length = 0 Then rcvModbusError(Nothing)
-        newTaratura(0) = CInt(aduTaratura(0) + (NumericTaratura.Value * 100))
-        ' The offset is added to the value just read back from register 237, so every click shifts
-        ' the calibration again. A field value of 0.5 adds 50 to the stored value.
-        request = mRtu.Write_Single_Register(237, newTaratura(0))
-        If request.Length = 0 Then sendModbusError(Nothing, True)
-        ' Register 259 is written with 0 only after the calibration register has been updated.
-        request = mRtu.Write_Single_Register(259, 0)
-        If request.Length = 0 Then sendModbusError(Nothing, True)
-        visualizzaMsg(My.Resources.OperazioneEseguita)
-        Timer4.Start()
+        Try
+            aduTaratura = mRtu.Read_Holding_Registers(237, 1)
+            If aduTaratura.Length = 0 Then rcvModbusError(Nothing)
+            newTaratura(0) = CInt(aduTaratura(0) + (NumericTaratura.Value * 100))
+            ' The offset is added to the value just read back from register 237, so every click shifts
+            ' the calibration again. A field value of 0.5 adds 50 to the stored value.
+            request = mRtu.Write_Single_Register(237, newTaratura(0))
+            If request.Length = 0 Then sendModbusError(Nothing, True)
+            ' Register 259 is written with 0 only after the calibration register has been updated.
+            request = mRtu.Write_Single_Register(259, 0)
+            If request.Length = 0 Then sendModbusError(Nothing, True)
+            If request.Length > 0 Then visualizzaMsg(My.Resources.OperazioneEseguita)
+        Finally
+            Timer4.Start()
+        End Try
     End Sub
 
     Private Sub HelpToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpToolStripMenuItem1.Click, btnHelp.Click
