@@ -6,9 +6,14 @@ Imports EasyQuadaTo
 ''' </summary>
 Public Class BootloaderTests
 
+    ''' <summary>
+    ''' The file also gives a byte at &amp;HFC00, past the end of the application: that page is not
+    ''' written, and the update still ends.
+    ''' </summary>
     <Fact>
     Public Sub UpdateWritesTheHexFileIntoTheUnitsFlash()
-        Dim file As String = Firmware()
+        Dim righe() As String = System.IO.File.ReadAllLines(Firmware())
+        Dim file As String = Scrivi(righe.Take(righe.Length - 1).Concat({Riga(0, &HC00, &H55), righe.Last()}).ToArray())
         Dim image As New HexImage()
         HexFile.Apri(image, file)
         Using b As New Banco(True)
@@ -36,6 +41,7 @@ Public Class BootloaderTests
             Dim memoria() As Byte = Flash()
             Assert.Equal(HexFile.Bytes(image, &H400, &HFBFE - &H400), memoria.Skip(&H400).Take(&HFBFE - &H400).ToArray())
             Assert.Equal(New Byte() {&H3D, &HC2}, memoria.Skip(&HFBFE).Take(2).ToArray())
+            Assert.Equal(&HFF, memoria(&HFC00))
         End Using
     End Sub
 

@@ -64,6 +64,13 @@ Public Class PaginaTestTests
                            Assert.Equal(passo.Item3, b.Registri()(242))
                            Assert.True(Ui.Attendi(Function() passo.Item2.Text = passo.Item4))
                        Next
+                       ' A unit that no longer answers: the failure is told, and no done message
+                       Banco.Comandi("quit")
+                       Thread.Sleep(1000)
+                       Using d As New Dialoghi()
+                           Ui.Clic(f.ButtonOpenCloseOUT1)
+                           Assert.Equal({Risorse.SendErr}, d.Testi)
+                       End Using
                        f.Dispose()
                    End Sub)
         End Using
