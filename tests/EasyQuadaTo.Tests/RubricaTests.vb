@@ -11,10 +11,12 @@ Public Class RubricaTests
     Public Sub ReadAllShowsEveryUsedSlotOfTheUnit()
         Using b As New Banco(True)
             Prepara("+390111111111", "+390222222222", "+390333333333", "-2")
+            ' Slot 2 again: "+39" (length 3) with characters left behind it, "+3999"
+            Banco.Comandi("set 277 811", "set 278 13113", "set 279 14649", "set 280 0", "set 259 65329")
             Ui.Run(Sub()
                        Dim f As Procedura_guidata = Pagina33(True)
                        Ui.Clic(f.btnLeggiTuttaRubrica)
-                       Assert.Equal(Elenco("1", "+390111111111", "3", "+390333333333"), f.txtContenutoRubrica.Text)
+                       Assert.Equal(Elenco("1", "+390111111111", "2", "+39", "3", "+390333333333"), f.txtContenutoRubrica.Text)
                        f.Dispose()
                    End Sub)
         End Using
