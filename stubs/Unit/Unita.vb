@@ -3,7 +3,8 @@
 ''' simulator started by stubs/start-unit.sh): 801 holding registers (0-800), the commands written
 ''' to register 259, a clock that runs on from the value last set, the live inputs, outputs,
 ''' counters, totals and temperature, and a SIM phonebook of 250 slots. Register use follows how
-''' the wizard reads and writes them (Procedura_guidata.4, 12, 14, 15, 16 and 17.vb).
+''' the wizard reads and writes them (Procedura_guidata.RicercaBootloader, Invio, PaginaTest,
+''' SimNumeri, ComandiTest and Rubrica.vb).
 ''' </summary>
 Public Class Unita
 
