@@ -366,7 +366,7 @@ Partial Public Class Procedura_guidata
         nuovaTab()
     End Sub
 
-    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNazioneSim.SelectedIndexChanged
+    Private Sub ComboBoxNazioneSim_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxNazioneSim.SelectedIndexChanged
         Try
             ' TryGetValue writes back through the ByRef property even on a miss, so an index that
             ' is not a key sets the text to Nothing. The next check then turns it into "+".
