@@ -211,8 +211,8 @@ Partial Public Class Procedura_guidata
         Dim newData(1) As Integer
         Dim response() As Integer
         Dim myRequest(2) As Byte
-        Dim newDecimalPoint As Integer
-        Dim newDecimalValue As frmSetContatore
+        Dim decimals As Integer
+        Dim frmSetC As frmSetContatore
         Timer4.Stop()
         ' Each counter handler opens the port itself at 38400 baud, 8 data bits, no parity and one
         ' stop bit. It closes the port at the end whether or not the dialog was confirmed.
@@ -222,16 +222,16 @@ Partial Public Class Procedura_guidata
             ' Register 267 packs two decimal counts: bits 8–9 belong to totalizer 1 and bits 0–1 to
             ' totalizer 2. Register 268 packs totalizers 3 and 4 the same way. For 0x0201 this gives 2
             ' here and 1 in Button15_Click.
-            newDecimalPoint = CInt((response(0) And &H300) / 256)
-            newDecimalValue = New frmSetContatore(TextBoxTot1.Text, newDecimalPoint)
+            decimals = CInt((response(0) And &H300) / 256)
+            frmSetC = New frmSetContatore(TextBoxTot1.Text, decimals)
             ' Nothing is written to the unit unless the dialog returns OK.
-            If newDecimalValue.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If frmSetC.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 newData = New Int32(1) {}
                 ' The entered value is scaled to an integer by 10^decimals, then split into a high and
                 ' a low 16-bit word, high first. With 2 decimals, 1000.00 becomes 100000, which is
                 ' sent as 1 and 34464.
-                newData(0) = CInt(((newDecimalValue.numNewVal.Value * (10 ^ newDecimalPoint)) And &HFFFF0000) / 65536)
-                newData(1) = CInt(CLng((newDecimalValue.numNewVal.Value * (10 ^ newDecimalPoint))) And &HFFFF)
+                newData(0) = CInt(((frmSetC.numNewVal.Value * (10 ^ decimals)) And &HFFFF0000) / 65536)
+                newData(1) = CInt(CLng((frmSetC.numNewVal.Value * (10 ^ decimals))) And &HFFFF)
                 ' Totalizer 1 occupies registers 123–124. Totalizers 2, 3 and 4 follow at 125, 127 and
                 ' 129, two registers each.
                 myRequest = mRtu.Write_Multiple_Register(123, 2, newData)
@@ -251,18 +251,18 @@ Partial Public Class Procedura_guidata
         Dim newData(1) As Integer
         Dim response() As Integer
         Dim myRequest(2) As Byte
-        Dim newDecimalPoint As Integer
-        Dim newDecimalValue As frmSetContatore
+        Dim decimals As Integer
+        Dim frmSetC As frmSetContatore
         Timer4.Stop()
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             response = mRtu.Read_Holding_Registers(267, 1)
-            newDecimalPoint = response(0) And &H3
-            newDecimalValue = New frmSetContatore(TextBoxTot2.Text, newDecimalPoint)
-            If newDecimalValue.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            decimals = response(0) And &H3
+            frmSetC = New frmSetContatore(TextBoxTot2.Text, decimals)
+            If frmSetC.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 newData = New Int32(1) {}
-                newData(0) = CInt(((newDecimalValue.numNewVal.Value * (10 ^ newDecimalPoint)) And &HFFFF0000) / 65536)
-                newData(1) = CInt(CLng((newDecimalValue.numNewVal.Value * (10 ^ newDecimalPoint))) And &HFFFF)
+                newData(0) = CInt(((frmSetC.numNewVal.Value * (10 ^ decimals)) And &HFFFF0000) / 65536)
+                newData(1) = CInt(CLng((frmSetC.numNewVal.Value * (10 ^ decimals))) And &HFFFF)
                 myRequest = mRtu.Write_Multiple_Register(125, 2, newData)
                 If myRequest.Length = 0 Then sendModbusError(Nothing, True)
                 myRequest = mRtu.Write_Single_Register(259, 65369)
@@ -278,18 +278,18 @@ Partial Public Class Procedura_guidata
         Dim newData(1) As Integer
         Dim response() As Integer
         Dim myRequest(2) As Byte
-        Dim newDecimalPoint As Integer
-        Dim newDecimalValue As frmSetContatore
+        Dim decimals As Integer
+        Dim frmSetC As frmSetContatore
         Timer4.Stop()
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             response = mRtu.Read_Holding_Registers(268, 1)
-            newDecimalPoint = CInt((response(0) And &H300) / 256)
-            newDecimalValue = New frmSetContatore(TextBoxTot3.Text, newDecimalPoint)
-            If newDecimalValue.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            decimals = CInt((response(0) And &H300) / 256)
+            frmSetC = New frmSetContatore(TextBoxTot3.Text, decimals)
+            If frmSetC.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 newData = New Int32(1) {}
-                newData(0) = CInt(((newDecimalValue.numNewVal.Value * (10 ^ newDecimalPoint)) And &HFFFF0000) / 65536)
-                newData(1) = CInt(CLng((newDecimalValue.numNewVal.Value * (10 ^ newDecimalPoint))) And &HFFFF)
+                newData(0) = CInt(((frmSetC.numNewVal.Value * (10 ^ decimals)) And &HFFFF0000) / 65536)
+                newData(1) = CInt(CLng((frmSetC.numNewVal.Value * (10 ^ decimals))) And &HFFFF)
                 myRequest = mRtu.Write_Multiple_Register(127, 2, newData)
                 If myRequest.Length = 0 Then sendModbusError(Nothing, True)
                 myRequest = mRtu.Write_Single_Register(259, 65370)
@@ -305,18 +305,18 @@ Partial Public Class Procedura_guidata
         Dim newData(1) As Integer
         Dim response() As Integer
         Dim myRequest(2) As Byte
-        Dim newDecimalPoint As Integer
-        Dim newDecimalValue As frmSetContatore
+        Dim decimals As Integer
+        Dim frmSetC As frmSetContatore
         Timer4.Stop()
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             response = mRtu.Read_Holding_Registers(268, 1)
-            newDecimalPoint = response(0) And &H3
-            newDecimalValue = New frmSetContatore(TextBoxTot4.Text, newDecimalPoint)
-            If newDecimalValue.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            decimals = response(0) And &H3
+            frmSetC = New frmSetContatore(TextBoxTot4.Text, decimals)
+            If frmSetC.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 newData = New Int32(1) {}
-                newData(0) = CInt(((newDecimalValue.numNewVal.Value * (10 ^ newDecimalPoint)) And &HFFFF0000) / 65536)
-                newData(1) = CInt(CLng((newDecimalValue.numNewVal.Value * (10 ^ newDecimalPoint))) And &HFFFF)
+                newData(0) = CInt(((frmSetC.numNewVal.Value * (10 ^ decimals)) And &HFFFF0000) / 65536)
+                newData(1) = CInt(CLng((frmSetC.numNewVal.Value * (10 ^ decimals))) And &HFFFF)
                 myRequest = mRtu.Write_Multiple_Register(129, 2, newData)
                 If myRequest.Length = 0 Then sendModbusError(Nothing, True)
                 myRequest = mRtu.Write_Single_Register(259, 65371)

@@ -156,12 +156,12 @@ Partial Public Class Procedura_guidata
             'letture delle configurazioni
             valore = mRtu.Read_Holding_Registers(267, 2)
             ' Bits 8-9 give a value of 0-3 and bits 0-1 another value of 0-3. Example: 513
-            ' (0x0201) gives decimale_1 = 2 and cifre_IN_1 = 1. The division is exact because the
+            ' (0x0201) gives decimali1 = 2 and decimali2 = 1. The division is exact because the
             ' mask leaves only multiples of 256.
-            Dim decimale_1 As Integer = (valore(0) And 768) / 256
-            Dim cifre_IN_1 As Integer = (valore(0) And 3)
-            Dim decimale_2 As Integer = (valore(1) And 768) / 256
-            Dim cifre_IN_2 As Integer = (valore(1) And 3)
+            Dim decimali1 As Integer = (valore(0) And 768) / 256
+            Dim decimali2 As Integer = (valore(0) And 3)
+            Dim decimali3 As Integer = (valore(1) And 768) / 256
+            Dim decimali4 As Integer = (valore(1) And 3)
 
             pBarReading.Value = 50
 
@@ -189,26 +189,26 @@ Partial Public Class Procedura_guidata
 
             ' Each count spans two 16-bit registers, high word first, then is scaled by its
             ' multiplier and a power of ten. Example: registers 1 and 34464 give 1*65536+34464 =
-            ' 100000; with multiplier 3 and decimale_1 = 2 this shows 3000.
+            ' 100000; with multiplier 3 and decimali1 = 2 this shows 3000.
             k = v_32(0) * 65536 + v_32(1)
-            TextBoxCount1.Text = ((k * valori_E(0)) / (10 ^ decimale_1)).ToString
+            TextBoxCount1.Text = ((k * valori_E(0)) / (10 ^ decimali1)).ToString
             k = v_32(2) * 65536 + v_32(3)
-            TextBoxCount2.Text = ((k * valori_E(1)) / (10 ^ cifre_IN_1)).ToString
+            TextBoxCount2.Text = ((k * valori_E(1)) / (10 ^ decimali2)).ToString
             k = v_32(4) * 65536 + v_32(5)
-            TextBoxCount3.Text = ((k * valori_E(2)) / (10 ^ decimale_2)).ToString
+            TextBoxCount3.Text = ((k * valori_E(2)) / (10 ^ decimali3)).ToString
             k = v_32(6) * 65536 + v_32(7)
-            TextBoxCount4.Text = ((k * valori_E(3)) / (10 ^ cifre_IN_2)).ToString
+            TextBoxCount4.Text = ((k * valori_E(3)) / (10 ^ decimali4)).ToString
 
             pBarReading.Value = 80
 
             k = v_32(8) * 65536 + v_32(9)
-            TextBoxTot1.Text = ((k * valori_E(0)) / (10 ^ decimale_1)).ToString
+            TextBoxTot1.Text = ((k * valori_E(0)) / (10 ^ decimali1)).ToString
             k = v_32(10) * 65536 + v_32(11)
-            TextBoxTot2.Text = ((k * valori_E(1)) / (10 ^ cifre_IN_1)).ToString
+            TextBoxTot2.Text = ((k * valori_E(1)) / (10 ^ decimali2)).ToString
             k = v_32(12) * 65536 + v_32(13)
-            TextBoxTot3.Text = ((k * valori_E(2)) / (10 ^ decimale_2)).ToString
+            TextBoxTot3.Text = ((k * valori_E(2)) / (10 ^ decimali3)).ToString
             k = v_32(14) * 65536 + v_32(15)
-            TextBoxTot4.Text = ((k * valori_E(3)) / (10 ^ cifre_IN_2)).ToString
+            TextBoxTot4.Text = ((k * valori_E(3)) / (10 ^ decimali4)).ToString
 
             pBarReading.Value = 80
             valore = mRtu.Read_Holding_Registers(260, 1)

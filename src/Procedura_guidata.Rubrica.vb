@@ -166,20 +166,19 @@ Partial Public Class Procedura_guidata
 
                     Dim file As String = openFileDialog.FileName
                     Using my_reader As StreamReader = My.Computer.FileSystem.OpenTextFileReader(file)
-                        Dim p As Object = 0
-                        Dim pippo As String
+                        Dim riga As String
                         Do
-                            pippo = my_reader.ReadLine()
+                            riga = my_reader.ReadLine()
                             ' Blank lines are not skipped: ReadLine returns "" for them, and that is
                             ' passed to addRubrica. The return value is ignored, so duplicates and
                             ' rejected numbers do not stop the import. addRubrica reopens and closes
                             ' the port for every line.
-                            If (Not pippo Is Nothing) Then
-                                addRubrica(pippo)
+                            If (Not riga Is Nothing) Then
+                                addRubrica(riga)
                                 DratefenGroupBoxRubricaEstesa.Enabled = True
                                 DratefenGroupBoxRubricaEstesa.Enabled = False
                             End If
-                        Loop While (Not pippo Is Nothing)
+                        Loop While (Not riga Is Nothing)
                     End Using
                     DratefenGroupBoxRubricaEstesa.Enabled = True
                     visualizzaMsg(My.Resources.RubricaImportSuccess)
@@ -286,17 +285,17 @@ Partial Public Class Procedura_guidata
             End If
             setconnParams()
             ReDim rubricaSim(8)
-            Dim comandoCostoZeroInt(1) As Integer
+            Dim postiRubrica(1) As Integer
             ProgressBar2.Value = 0
-            comandoCostoZeroInt = mRtu.Read_Holding_Registers(276, 1) 'legge il numero in posizione indexComandoCostoZero
+            postiRubrica = mRtu.Read_Holding_Registers(276, 1)
             ' Only the high byte of register 276 is kept and used as the number of slots to read,
             ' e.g. &H3200 gives 50.
-            comandoCostoZeroInt(0) = (comandoCostoZeroInt(0) And &HFF00) / 2 ^ 8
+            postiRubrica(0) = (postiRubrica(0) And &HFF00) / 2 ^ 8
 
             Dim z As Integer
             ' Slots are counted from 1 on the device and from 0 in the cache. Cache entries above
             ' the count are not touched, so they keep whatever they held before.
-            For z = 1 To comandoCostoZeroInt(0)
+            For z = 1 To postiRubrica(0)
                 'seleziono numero in registro pos. i
                 Dim select_number_in() As Integer
                 set_selec_in = mRtu.Write_Single_Register(275, z)
@@ -537,7 +536,7 @@ Partial Public Class Procedura_guidata
     Private Sub NumericUpDownTempHyst_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericUpDownTempHyst.ValueChanged
         NumericUpDownTempHyst2.Text = CStr(NumericUpDownTempHyst.Value)
     End Sub
-    Private Sub Button1_Click_1(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCancelli.Click
+    Private Sub ButtonCancelli_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCancelli.Click
         Tipo_applicazione = Applicazione.CANCELLI
         stato = 3
         btnAvanti.Enabled = False

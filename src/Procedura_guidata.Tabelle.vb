@@ -375,15 +375,15 @@ Partial Public Class Procedura_guidata
     ''' country equals its table key only while the keys have no gaps.
     ''' </summary>
     Private Sub PopolaComboBoxNazioneSim()
-        Dim stato As String = ""
+        Dim nazione As String = ""
         Dim i As Integer
         For i = 0 To statoInternazionali.Count - 1
             ' Any exception is swallowed and the loop moves on to the next key. If a key is
             ' skipped, every later country moves up one place in the combo and no longer lines up
             ' with its key.
             Try
-                statoInternazionali.TryGetValue(i, stato)
-                ComboBoxNazioneSim.Items.Add(stato)
+                statoInternazionali.TryGetValue(i, nazione)
+                ComboBoxNazioneSim.Items.Add(nazione)
             Catch ex As Exception
             End Try
         Next
