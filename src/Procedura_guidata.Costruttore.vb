@@ -19,7 +19,7 @@ Partial Public Class Procedura_guidata
         comandiVelociId = New Dictionary(Of Integer, Integer)
         codiciInternazionali = New Dictionary(Of Integer, String)
         statoInternazionali = New Dictionary(Of Integer, String)
-        ReDim emptySimNoIndex(249)
+        ReDim postiOccupati(249)
         ReDim simNumeri(249)
         impostaChiavi()
     End Sub

@@ -115,8 +115,8 @@ Partial Public Class Procedura_guidata
                 leggiRubricaSim()
                 aggiorna_elenco_numeri()
                 Using my_writer As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(file, True)
-                    For i As Integer = 0 To emptySimNoIndex.Length - 1
-                        If (emptySimNoIndex(i) = 1) Then my_writer.WriteLine(simNumeri(i))
+                    For i As Integer = 0 To postiOccupati.Length - 1
+                        If (postiOccupati(i) = 1) Then my_writer.WriteLine(simNumeri(i))
                     Next
                 End Using
 
@@ -160,7 +160,7 @@ Partial Public Class Procedura_guidata
                     txtContenutoRubrica.Text = ""
                     ' The cache holds 250 slots, 0 to 249; both arrays must be at least that long.
                     For i As Integer = 0 To 249
-                        emptySimNoIndex(i) = 0
+                        postiOccupati(i) = 0
                         simNumeri(i) = ""
                     Next i
 
@@ -211,7 +211,7 @@ Partial Public Class Procedura_guidata
         End If
         txtContenutoRubrica.Text = ""
         For i = 0 To 249
-            emptySimNoIndex(i) = 0
+            postiOccupati(i) = 0
             simNumeri(i) = ""
         Next i
 
@@ -246,7 +246,7 @@ Partial Public Class Procedura_guidata
             erroreRubrica() : Return
         End If
 
-        emptySimNoIndex(numUpDownIndiceRubricaCancellare.Value - 1) = 0
+        postiOccupati(numUpDownIndiceRubricaCancellare.Value - 1) = 0
         simNumeri(numUpDownIndiceRubricaCancellare.Value - 1) = ""
         aggiorna_elenco_numeri()
 
@@ -329,10 +329,10 @@ Partial Public Class Procedura_guidata
                 ' A zero first register marks an empty slot; otherwise all nine registers are
                 ' decoded into the number.
                 If (rubricaSim(0) = 0) Then
-                    emptySimNoIndex(z - 1) = 0
+                    postiOccupati(z - 1) = 0
                     simNumeri(z - 1) = ""
                 Else
-                    emptySimNoIndex(z - 1) = 1
+                    postiOccupati(z - 1) = 1
                     simNumeri(z - 1) = ConvertiRegistriInStringa(9, rubricaSim)
                 End If
                 ' The bar is scaled to 250 slots, not to the count read: with 50 slots it stops at
@@ -387,8 +387,8 @@ Partial Public Class Procedura_guidata
         ' flagged it stays 0, and the cache update at the end indexes -1 and throws after the
         ' device was written; btnAggiungiRubrica's Catch then shows RubricaPiena.
         Dim indiceLibero As Integer = 0
-        For i As Integer = 0 To emptySimNoIndex.Length - 1
-            If (Not Me.emptySimNoIndex(i) = 1) Then
+        For i As Integer = 0 To postiOccupati.Length - 1
+            If (Not Me.postiOccupati(i) = 1) Then
                 indiceLibero = i + 1
                 Exit For
             End If
@@ -462,7 +462,7 @@ Partial Public Class Procedura_guidata
 
         ProgressBar2.Value = 100
 
-        emptySimNoIndex(indiceLibero - 1) = 1
+        postiOccupati(indiceLibero - 1) = 1
         simNumeri(indiceLibero - 1) = numero
         aggiorna_elenco_numeri()
         mCom.Serial_Close()
@@ -477,8 +477,8 @@ Partial Public Class Procedura_guidata
     Private Sub aggiorna_elenco_numeri()
 
         txtContenutoRubrica.Text = ""
-        For i As Integer = 0 To emptySimNoIndex.Length - 1
-            If (emptySimNoIndex(i) = 1) Then txtContenutoRubrica.Text = txtContenutoRubrica.Text & (i + 1).ToString & "        " & simNumeri(i) & vbCr & vbLf
+        For i As Integer = 0 To postiOccupati.Length - 1
+            If (postiOccupati(i) = 1) Then txtContenutoRubrica.Text = txtContenutoRubrica.Text & (i + 1).ToString & "        " & simNumeri(i) & vbCr & vbLf
 
         Next
 

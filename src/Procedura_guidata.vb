@@ -138,9 +138,9 @@ Partial Public Class Procedura_guidata
     ''' The array is Nothing until it is assigned, so Length or For Each on it before then throws
     ''' NullReferenceException. ReDim Preserve keeps existing elements; a plain ReDim clears them.
     ''' </summary>
-    Private emptySimNoIndex() As Integer 'Per gestire le Sim no
+    Private postiOccupati() As Integer 'Per gestire le Sim no
     ''' <summary>
-    ''' Nothing until assigned, like emptySimNoIndex.
+    ''' Nothing until assigned, like postiOccupati.
     ''' </summary>
     Private simNumeri As String()
 
