@@ -63,7 +63,7 @@ Partial Class Procedura_guidata
             Me.Tab.TabPages.RemoveAt(0)
         Next
 
-        stato = 0
+        stato = Schermata.INTRO
         ' Only the page for the current step is kept in the control, so the user moves through the
         ' wizard with Back and Next only.
         Me.Tab.TabPages.Add(tabs(stato))

@@ -434,7 +434,7 @@ Partial Public Class Procedura_guidata
 
                 ' This is reached only when every read above succeeded. A partial load therefore
                 ' never advances the wizard.
-                stato = 7
+                stato = Schermata.CFG_CARICATA
 
                 ' The step value is assigned before nuovaTab is called.
                 nuovaTab()

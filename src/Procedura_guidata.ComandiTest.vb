@@ -169,7 +169,7 @@ Partial Public Class Procedura_guidata
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Both handlers move the wizard to stato 3 with forward navigation disabled and the form
         ' set offline.
-        stato = 3
+        stato = Schermata.MENU_CFG
         nuovaTab()
         btnIndietro.Enabled = True
         btnAvanti.Enabled = False
@@ -177,7 +177,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub Button12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        stato = 3
+        stato = Schermata.MENU_CFG
         nuovaTab()
         btnIndietro.Enabled = True
         btnAvanti.Enabled = False

@@ -46,13 +46,13 @@ Partial Public Class Procedura_guidata
         Me.pBar2.Value = 0
         Me.pBar2.Visible = True
         If receiveModbus() Then
-            stato = 7
+            stato = Schermata.CFG_CARICATA
             nuovaTab()
             Me.btnIndietro.Enabled = True
             Me.btnAvanti.Enabled = False
 
         Else
-            stato = 1
+            stato = Schermata.CONNESSIONE
             txtStato.Text = My.Resources.StNonConnesso
             nuovaTab()
             Me.btnIndietro.Enabled = True

@@ -28,7 +28,7 @@ Partial Public Class Procedura_guidata
         Timer2.Stop()
         Timer4.Stop()
         Timer5.Stop()
-        stato = 0
+        stato = Schermata.INTRO
         txtStato.Text = My.Resources.StNonConnesso
         btnAvanti.Enabled = True
         btnIndietro.Enabled = False

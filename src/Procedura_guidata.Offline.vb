@@ -8,7 +8,7 @@ Partial Public Class Procedura_guidata
 #End Region
 
     Private Sub btnOffline_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOffline.Click
-        stato = 43
+        stato = Schermata.MENU_APPLICAZIONI
         nuovaTab()
         btnIndietro.Enabled = True
         ' In offline mode only Back stays enabled; Forward is disabled.
@@ -42,7 +42,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub btnNuovaCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNuovaCfg.Click
 
-        stato = 10
+        stato = Schermata.CONFIGURAZIONE_SIM
         btnIndietro.Enabled = True
         btnAvanti.Enabled = True
         ' The default configuration is loaded before nuovaTab is called.

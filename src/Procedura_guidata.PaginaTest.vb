@@ -26,7 +26,7 @@ Partial Public Class Procedura_guidata
             ' default serial settings. Timer2_action runs once right away so the screen does not
             ' wait for the first tick.
             If ricercaOffline() = False Then
-                stato = 2
+                stato = Schermata.RICERCA_AUTOMATICA
                 txtStato.Text = My.Resources.StNonConnesso
                 nuovaTab()
                 btnIndietro.Enabled = False
@@ -60,7 +60,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub btnChangeCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnChangeCfg.Click
-        stato = 10
+        stato = Schermata.CONFIGURAZIONE_SIM
         nuovaTab()
         btnIndietro.Enabled = True
         btnAvanti.Enabled = True
@@ -97,7 +97,7 @@ Partial Public Class Procedura_guidata
                 Timer4.Stop()
                 visualizzaMsg(My.Resources.CambioParModbus)
                 txtStato.Text = My.Resources.StNonConnesso
-                stato = 1
+                stato = Schermata.CONNESSIONE
 
                 txtStato.Text = My.Resources.StNonConnesso
                 btnAvanti.Enabled = False
@@ -322,7 +322,7 @@ Partial Public Class Procedura_guidata
 
                 Timer2.Stop()
                 Timer5.Stop()
-                stato = 0
+                stato = Schermata.INTRO
                 Timer4.Stop()
                 txtStato.Text = My.Resources.StNonConnesso
                 btnAvanti.Enabled = True

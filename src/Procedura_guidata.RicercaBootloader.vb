@@ -68,7 +68,7 @@ Partial Public Class Procedura_guidata
     Private Sub btnRicercaAut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRicercaAut.Click
         Dim i As Integer
 
-        Me.stato = 2
+        Me.stato = Schermata.RICERCA_AUTOMATICA
         nuovaTab()
         Me.offline = False
         setOffline(Me.offline)
@@ -110,7 +110,7 @@ Partial Public Class Procedura_guidata
                     End If
                     txtStato.Text = My.Resources.StConnesso + firmwareVers.ToString
                     visualizzaMsg(My.Resources.TrovatoZ)
-                    stato = 43
+                    stato = Schermata.MENU_APPLICAZIONI
                     nuovaTab()
                     Me.btnIndietro.Enabled = True
                     Me.btnAvanti.Enabled = False
@@ -153,7 +153,7 @@ Partial Public Class Procedura_guidata
                                 End If
                                 txtStato.Text = My.Resources.StConnesso + firmwareVers.ToString
                                 visualizzaMsg(My.Resources.TrovatoZ)
-                                stato = 43
+                                stato = Schermata.MENU_APPLICAZIONI
                                 nuovaTab()
                                 Me.btnIndietro.Enabled = True
                                 Me.btnAvanti.Enabled = False
@@ -181,7 +181,7 @@ Partial Public Class Procedura_guidata
         End If
         visualizzaMsg(My.Resources.NonTrovatoZ)
         txtStato.Text = My.Resources.StNonConnesso
-        Me.stato = 1
+        Me.stato = Schermata.CONNESSIONE
         nuovaTab()
         Me.btnIndietro.Enabled = True
         Me.btnAvanti.Enabled = False
@@ -193,7 +193,7 @@ Partial Public Class Procedura_guidata
 
             Timer5.Start()
 
-            Me.stato = 2
+            Me.stato = Schermata.RICERCA_AUTOMATICA
             nuovaTab()
             Me.btnIndietro.Enabled = False
             Me.btnAvanti.Enabled = False
@@ -224,7 +224,7 @@ Partial Public Class Procedura_guidata
             End If
             visualizzaMsg(My.Resources.NonTrovatoZ)
             txtStato.Text = My.Resources.StNonConnesso
-            Me.stato = 1
+            Me.stato = Schermata.CONNESSIONE
             nuovaTab()
             Me.btnIndietro.Enabled = True
             Me.btnAvanti.Enabled = False
@@ -233,7 +233,7 @@ Partial Public Class Procedura_guidata
         Catch ex As Exception
             visualizzaMsg(My.Resources.NonTrovatoZ)
             txtStato.Text = My.Resources.StNonConnesso
-            Me.stato = 1
+            Me.stato = Schermata.CONNESSIONE
             nuovaTab()
             Me.btnIndietro.Enabled = True
             Me.btnAvanti.Enabled = False
@@ -263,7 +263,7 @@ Partial Public Class Procedura_guidata
             ' counts as reaching the bootloader.
             If retrieveInfo() <> 2 Then
                 txtStato.Text = My.Resources.StConnesso + firmwareVers.ToString
-                stato = 4
+                stato = Schermata.AGGIORNAMENTO_SW
                 nuovaTab()
                 Me.btnIndietro.Enabled = True
                 Me.btnAvanti.Enabled = False
@@ -286,7 +286,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub bootloader_fail()
         bl_reset()
-        stato = 1
+        stato = Schermata.CONNESSIONE
         nuovaTab()
         Me.btnIndietro.Enabled = True
         Me.btnAvanti.Enabled = False
@@ -328,7 +328,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub btnSendUpdateFw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendUpdateFw.Click
         If visualizzaConfermaMsg(My.Resources.UpdateWarn) Then
-            stato = 5
+            stato = Schermata.AGGIORNAMENTO_SW2
             nuovaTab()
             Me.ButtonHome.Enabled = False
             Me.btnAvanti.Enabled = False
@@ -367,7 +367,7 @@ Partial Public Class Procedura_guidata
         Threading.Thread.Sleep(1000)         ' attendo reset micro
         Timer5.Stop()
         serialCommProc.portClose()
-        stato = 1
+        stato = Schermata.CONNESSIONE
         Me.btnIndietro.Enabled = False
         Me.btnAvanti.Enabled = True
         Me.ButtonHome.Enabled = True
@@ -388,7 +388,7 @@ Partial Public Class Procedura_guidata
                 ' After a failure, the page stays if the bootloader still answers so the user can
                 ' retry. Otherwise the wizard returns to page 1 as disconnected.
                 If Not serialCommProc.CheckBL Then
-                    stato = 1
+                    stato = Schermata.CONNESSIONE
                     Me.btnIndietro.Enabled = True
                     Me.btnAvanti.Enabled = False
                     txtStato.Text = My.Resources.StNonConnesso
@@ -444,7 +444,7 @@ Partial Public Class Procedura_guidata
                 ' Same recovery as a failed update: page 1 only when the bootloader no longer
                 ' answers.
                 If Not serialCommProc.CheckBL Then
-                    stato = 1
+                    stato = Schermata.CONNESSIONE
                     Me.btnIndietro.Enabled = True
                     Me.btnAvanti.Enabled = False
                     txtStato.Text = My.Resources.StNonConnesso
@@ -498,7 +498,7 @@ Partial Public Class Procedura_guidata
         openFileDialog1.FilterIndex = 2
         openFileDialog1.RestoreDirectory = True
         If openFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            stato = 4
+            stato = Schermata.AGGIORNAMENTO_SW
             nuovaTab()
             Me.ButtonHome.Enabled = False
             Me.btnAvanti.Enabled = False
@@ -515,7 +515,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub backgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        Me.stato = 4
+        Me.stato = Schermata.AGGIORNAMENTO_SW
         nuovaTab()
         Me.ButtonHome.Enabled = True
         Me.btnAvanti.Enabled = False

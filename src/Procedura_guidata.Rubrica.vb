@@ -538,42 +538,42 @@ Partial Public Class Procedura_guidata
     End Sub
     Private Sub ButtonCancelli_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCancelli.Click
         Tipo_applicazione = Applicazione.CANCELLI
-        stato = 3
+        stato = Schermata.MENU_CFG
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()
     End Sub
     Private Sub ButtonSolare_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonSolare.Click
         Tipo_applicazione = Applicazione.SOLARE
-        stato = 3
+        stato = Schermata.MENU_CFG
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()
     End Sub
     Private Sub ButtonCaldaie_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonCaldaie.Click
         Tipo_applicazione = Applicazione.CALDAIE
-        stato = 3
+        stato = Schermata.MENU_CFG
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()
     End Sub
     Private Sub ButtonTimer_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonTimer.Click
         Tipo_applicazione = Applicazione.TIMER
-        stato = 3
+        stato = Schermata.MENU_CFG
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()
     End Sub
     Private Sub ButtonVending_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonVending.Click
         Tipo_applicazione = Applicazione.VENDING
-        stato = 3
+        stato = Schermata.MENU_CFG
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()
     End Sub
     Private Sub ButtonBlackout_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonBlackout.Click
         Tipo_applicazione = Applicazione.BLACKOUT
-        stato = 3
+        stato = Schermata.MENU_CFG
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()
@@ -584,14 +584,14 @@ Partial Public Class Procedura_guidata
     ''' </summary>
     Private Sub ButtonAntifurto_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonAntifurto.Click
         Tipo_applicazione = Applicazione.ANTIFURTO
-        stato = 44
+        stato = Schermata.CONNESSIONI_ANTIFURTO
         btnAvanti.Enabled = True
         btnIndietro.Enabled = True
         nuovaTab()
     End Sub
     Private Sub ButtonAvanzata_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonAvanzata.Click
         Tipo_applicazione = Applicazione.AVANZATA
-        stato = 3
+        stato = Schermata.MENU_CFG
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()

@@ -47,13 +47,13 @@ Partial Public Class Procedura_guidata
 #End Region
     Private Sub btnModCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnModCfg.Click
         ' Setting stato before nuovaTab decides which page nuovaTab shows.
-        stato = 6
+        stato = Schermata.LEGGI_CFG_ESISTENTE
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()
     End Sub
     Private Sub ButtonTornaMenuCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonTornaMenuCfg.Click
-        stato = 3
+        stato = Schermata.MENU_CFG
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
         nuovaTab()
@@ -83,7 +83,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub btnRicercaMan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         'Apre finestra dove cercare manualmente le porte seriali
-        stato = 11
+        stato = Schermata.RUBRICA_COMANDI
         Me.nuovaTab()
         btnIndietro.Enabled = True
         btnAvanti.Enabled = True
@@ -103,7 +103,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Sub btnSendMultipleStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        stato = 17
+        stato = Schermata.ALLARME_PRESENZA_RETE
         nuovaTab()
         btnIndietro.Enabled = True
         btnAvanti.Enabled = False
@@ -114,7 +114,7 @@ Partial Public Class Procedura_guidata
         ' parity and baud if none was chosen, and the port scan restarts. Nothing is sent.
         If offline = True Then
             If Not ricercaOffline() Then
-                stato = 3
+                stato = Schermata.MENU_CFG
                 Me.nuovaTab()
                 btnIndietro.Enabled = True
                 btnAvanti.Enabled = False
@@ -360,7 +360,7 @@ Partial Public Class Procedura_guidata
         ' Timer4 is stopped before the wizard returns to state 1, so no ticks are left running
         ' there.
         Me.Timer4.Stop()
-        stato = 1
+        stato = Schermata.CONNESSIONE
         btnAvanti.Enabled = True
         btnIndietro.Enabled = True
         nuovaTab()
@@ -532,7 +532,7 @@ Partial Public Class Procedura_guidata
         Timer4.Start()
     End Sub
     Private Sub btnReportSMSfast_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnReportSMSfast.Click
-        stato = 36
+        stato = Schermata.CFG_TASCABILE_FAST
         ' The report page opens with print password index 1 preselected.
         ComboBoxPrintPassword.SelectedIndex = 1
         btnIndietro.Enabled = True

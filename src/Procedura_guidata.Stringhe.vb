@@ -3,7 +3,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub btnTestCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTestCfg.Click
 
-        stato = 8
+        stato = Schermata.TEST_CFG
 
         nuovaTab()
 
