@@ -11,7 +11,7 @@ Public Class HexImage
     End Enum
 
     Private Const IMAGE_SIZE As Integer = &H10000
-    Private Const PAGE_SIZE As Integer = 512
+    Friend Const PAGE_SIZE As Integer = 512
 
     Private mImage() As Byte = NewImage()
     Private mPageSpecified(IMAGE_SIZE \ PAGE_SIZE - 1) As Boolean

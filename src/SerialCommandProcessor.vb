@@ -675,7 +675,7 @@ Public Class SerialCommandProcessor
         Dim pageSize As UInt32
 
         ' Get the page boundary address that is above the start address
-        pageBoundaryAddr = (startaddr + &H200) And &HFFFFFE00UI
+        pageBoundaryAddr = (startaddr + HexImage.PAGE_SIZE) And &HFFFFFE00UI
 
         ' Compare the page boundary address to the end address depending on their relationship 
         ' to compute the page size
@@ -1120,7 +1120,7 @@ Public Class SerialCommandProcessor
                 ' The CRC covers the whole 512-byte page, not just mProgramPageBytes. It is taken
                 ' from the HEX image before the erase and later compared with the CRC the target
                 ' returns for the same page.
-                mProgramPageCRC = mHexImage.GetHexImagePartialCRC(mProgramPageAddr, 512)
+                mProgramPageCRC = mHexImage.GetHexImagePartialCRC(mProgramPageAddr, HexImage.PAGE_SIZE)
 
                 mRequestCommand = CMD_ERASE_FLASH_PAGE
                 mRequestDescription = "Erase Page"
@@ -1168,7 +1168,7 @@ Public Class SerialCommandProcessor
                 mProgramError = False
                 mProgramPageAddr = pageAddr
                 mProgramPageIndex = pageIndex
-                mProgramEndAddr = pageAddr + 512
+                mProgramEndAddr = pageAddr + HexImage.PAGE_SIZE
 
                 mProgramPageBytes = _computePageSizeFromAddr(pageAddr, mProgramEndAddr)
                 mProgramPageByteIndex = 0
@@ -1246,7 +1246,7 @@ Public Class SerialCommandProcessor
                 mProgramPageBlockIndex = 0
 
                 ' Compute disk CRC for comparison on return
-                mProgramPageCRC = mHexImage.GetHexImagePartialCRC(mProgramPageAddr, 512)
+                mProgramPageCRC = mHexImage.GetHexImagePartialCRC(mProgramPageAddr, HexImage.PAGE_SIZE)
 
                 ' Special case for last page. Coded as fixed here, but can be programmed as
                 ' a parameter. See comments for numbers
