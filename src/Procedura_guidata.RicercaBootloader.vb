@@ -406,14 +406,14 @@ Partial Public Class Procedura_guidata
         If serialCommProc.getDeletedAllPages = True Then
             doneDelete(True)
         Else
-            prev = deletingReg
-            deletingReg = serialCommProc.getdeletingRegister
+            prev = deletingPage
+            deletingPage = serialCommProc.getdeletingPage
             ' Erase phase fills only the first 30 percent of the bar, leaving 70 for writing. A
             ' register of 64 shows 64*30/128 = 15, and 128 shows 30.
-            barUpdate.Value = CDbl(deletingReg) * 30 / 128
+            barUpdate.Value = CDbl(deletingPage) * 30 / 128
             ' Stall detection as in Timer3: six ticks without a new page erased end the erase as
             ' failed.
-            If deletingReg = prev Then
+            If deletingPage = prev Then
                 counter += 1
                 If counter = 6 Then
                     doneDelete(False)
@@ -464,12 +464,12 @@ Partial Public Class Procedura_guidata
             doneUpdate(True)
         Else
             prev = barUpdate.Value
-            thisReg = serialCommProc.getthisRegister
-            If (thisReg > hexImage.AppFWstartAddr) And (thisReg < hexImage.AppFWendAddr) Then
+            writingAddr = serialCommProc.getwritingAddr
+            If (writingAddr > hexImage.AppFWstartAddr) And (writingAddr < hexImage.AppFWendAddr) Then
                 ' Write phase fills 30 to 100. Only addresses strictly inside the image move the
-                ' bar. Example: start &H1000, end &H9000 gives appLength &H8000; thisReg &H5000
+                ' bar. Example: start &H1000, end &H9000 gives appLength &H8000; writingAddr &H5000
                 ' gives &H4000*70/&H8000 + 30 = 65.
-                barUpdate.Value = ((CDbl(thisReg - hexImage.AppFWstartAddr) * 70) / CDbl(appLength)) + 30
+                barUpdate.Value = ((CDbl(writingAddr - hexImage.AppFWstartAddr) * 70) / CDbl(appLength)) + 30
             End If
             ' Stall detection: six consecutive Timer3 ticks with the bar unchanged abort the
             ' update as failed. Any movement resets the count, and the count is zeroed again when

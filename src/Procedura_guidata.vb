@@ -115,8 +115,8 @@ Partial Public Class Procedura_guidata
     ''' Visual Basic, 0 minus 1 throws OverflowException instead of wrapping to 4,294,967,295.
     ''' </summary>
     Private appLength As UInteger
-    Private deletingReg As UInteger
-    Private thisReg As UInteger
+    Private deletingPage As UInteger
+    Private writingAddr As UInteger
     ''' <summary>
     ''' Integer ranges from -2,147,483,648 to 2,147,483,647. Adding 1 to the maximum throws
     ''' OverflowException while overflow checks are on.

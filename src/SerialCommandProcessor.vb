@@ -112,8 +112,8 @@ Public Class SerialCommandProcessor
     Private receivedByte As Byte
     Private FwPresente As String
     Private outputString As String
-    Private deletingRegister As UInt32
-    Private thisRegister As UInt32
+    Private deletingPage As UInt32
+    Private writingAddr As UInt32
     Private mOpenCloseButton As Button = Nothing
     Private gotAnswer As Boolean
     Private counter As Integer = 0
@@ -212,21 +212,21 @@ Public Class SerialCommandProcessor
     ''' <summary>
     ''' Backed by a UInt32, so the string converts implicitly and the setter needs a numeric string.
     ''' </summary>
-    Public Property getdeletingRegister() As String
+    Public Property getdeletingPage() As String
         Get
-            Return deletingRegister
+            Return deletingPage
         End Get
         Set(ByVal value As String)
-            deletingRegister = value
+            deletingPage = value
         End Set
     End Property
 
-    Public Property getthisRegister() As String
+    Public Property getwritingAddr() As String
         Get
-            Return thisRegister
+            Return writingAddr
         End Get
         Set(ByVal value As String)
-            thisRegister = value
+            writingAddr = value
         End Set
     End Property
 
@@ -1195,7 +1195,7 @@ Public Class SerialCommandProcessor
 
                 ' Exposes the page index currently being erased. It is reset to 0 when the erase
                 ' chain ends.
-                deletingRegister = pageIndex
+                deletingPage = pageIndex
                 ' Write command to the serial port
                 _writeToSerialPort(mRequestTxSize)
                 ' Return if page erase was successful; otherwise, end operation without error
@@ -1204,7 +1204,7 @@ Public Class SerialCommandProcessor
                 ' This is set after _finish_program, which does not touch this flag, so callers
                 ' polling getDeletedAllPages see True only once the chain has finished.
                 mDeletedAllPages = True
-                deletingRegister = 0
+                deletingPage = 0
 
             End If
         End If
@@ -1617,7 +1617,7 @@ Public Class SerialCommandProcessor
             If mProgramRunning Then
                 If (mProgramStatus = _STS_WRITE_BLOCK) AndAlso (Not mResponseError) Then
 
-                    thisRegister = mProgramPageAddr
+                    writingAddr = mProgramPageAddr
                     _programWriteFlashBlock()
                 Else
                     ' Process error (abort operation )
