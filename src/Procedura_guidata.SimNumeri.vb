@@ -16,8 +16,6 @@ Partial Public Class Procedura_guidata
         Try
             Dim COMports() As String
             Dim i As Integer
-            Dim ind As Integer
-            ind = cmbModbusCom.SelectedIndex
             Dim sel As Object = cmbModbusCom.SelectedItem
             COMports = mCom.Get_Serial()
             ' String sorting puts "COM10" before "COM3", so {"COM1","COM10","COM3"} lists as COM3,
