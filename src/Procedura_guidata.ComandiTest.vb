@@ -115,7 +115,7 @@ Partial Public Class Procedura_guidata
         ' Timer4 is stopped first so it does not tick between this read and the write-back below.
         Try
             aduTaratura = mRtu.Read_Holding_Registers(237, 1)
-            If aduTaratura.Length = 0 Then rcvModbusError(Nothing)
+            If aduTaratura.Length = 0 Then rcvModbusError(Nothing) : Return
             newTaratura(0) = CInt(aduTaratura(0) + (NumericTaratura.Value * 100))
             ' The offset is added to the value just read back from register 237, so every click shifts
             ' the calibration again. A field value of 0.5 adds 50 to the stored value.
@@ -219,6 +219,7 @@ Partial Public Class Procedura_guidata
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             response = mRtu.Read_Holding_Registers(267, 1)
+            If response.Length = 0 Then rcvModbusError(Nothing) : Return
             ' Register 267 packs two decimal counts: bits 8–9 belong to totalizer 1 and bits 0–1 to
             ' totalizer 2. Register 268 packs totalizers 3 and 4 the same way. For 0x0201 this gives 2
             ' here and 1 in Button15_Click.
@@ -257,6 +258,7 @@ Partial Public Class Procedura_guidata
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             response = mRtu.Read_Holding_Registers(267, 1)
+            If response.Length = 0 Then rcvModbusError(Nothing) : Return
             decimals = response(0) And &H3
             frmSetC = New frmSetContatore(TextBoxTot2.Text, decimals)
             If frmSetC.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -284,6 +286,7 @@ Partial Public Class Procedura_guidata
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             response = mRtu.Read_Holding_Registers(268, 1)
+            If response.Length = 0 Then rcvModbusError(Nothing) : Return
             decimals = CInt((response(0) And &H300) / 256)
             frmSetC = New frmSetContatore(TextBoxTot3.Text, decimals)
             If frmSetC.ShowDialog() = Windows.Forms.DialogResult.OK Then
@@ -311,6 +314,7 @@ Partial Public Class Procedura_guidata
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, IO.Ports.Parity.None, 8, IO.Ports.StopBits.One, 300, IO.Ports.Handshake.None)
             response = mRtu.Read_Holding_Registers(268, 1)
+            If response.Length = 0 Then rcvModbusError(Nothing) : Return
             decimals = response(0) And &H3
             frmSetC = New frmSetContatore(TextBoxTot4.Text, decimals)
             If frmSetC.ShowDialog() = Windows.Forms.DialogResult.OK Then

@@ -425,6 +425,7 @@ Partial Public Class Procedura_guidata
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
             val = mRtu.Read_Holding_Registers(267, 1)
+            If val.Length = 0 Then Me.rcvModbusError(Nothing) : Return
             ' Register 267 carries the decimal count of counter 1 in bits 8-9 and of counter 2 in bits
             ' 0-1; register 268 does the same for counters 3 and 4. For example, 267 = &H0201 gives
             ' counter 1 two decimals and counter 2 one.
@@ -457,6 +458,7 @@ Partial Public Class Procedura_guidata
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
             val = mRtu.Read_Holding_Registers(267, 1)
+            If val.Length = 0 Then Me.rcvModbusError(Nothing) : Return
             Dim decimals As Integer = val(0) And 3
             Dim frmSetC As New frmSetContatore(TextBoxCount2.Text, decimals)
             If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -481,6 +483,7 @@ Partial Public Class Procedura_guidata
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
             val = mRtu.Read_Holding_Registers(268, 1)
+            If val.Length = 0 Then Me.rcvModbusError(Nothing) : Return
             Dim decimals As Integer = (val(0) And 768) / 256
             Dim frmSetC As New frmSetContatore(TextBoxCount3.Text, decimals)
             If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
@@ -504,6 +507,7 @@ Partial Public Class Procedura_guidata
         Try
             mCom.Serial_Open(cmbModbusCom.SelectedItem, 38400, Parity.None, 8, StopBits.One, 300, Handshake.None)
             val = mRtu.Read_Holding_Registers(268, 1)
+            If val.Length = 0 Then Me.rcvModbusError(Nothing) : Return
             Dim decimals As Integer = val(0) And 3
             Dim frmSetC As New frmSetContatore(TextBoxCount4.Text, decimals)
             If frmSetC.ShowDialog() = System.Windows.Forms.DialogResult.OK Then

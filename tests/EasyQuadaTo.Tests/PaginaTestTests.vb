@@ -100,6 +100,15 @@ Public Class PaginaTestTests
                            End Using
                            Assert.True(Ui.Attendi(Function() p.Item2.Text = CDbl(p.Item3).ToString()), p.Item2.Name & ": " & p.Item2.Text)
                        Next
+                       ' A unit that no longer answers the decimals' read: each button tells it and opens no dialog
+                       Banco.Comandi("quit")
+                       For Each p In prove
+                           Using d As New Dialoghi()
+                               Ui.Clic(p.Item1)
+                               Assert.Equal({Risorse.ReadErr}, d.Testi)
+                           End Using
+                           Assert.True(f.Timer4.Enabled)
+                       Next
                        f.Dispose()
                    End Sub)
         End Using
@@ -122,6 +131,13 @@ Public Class PaginaTestTests
                            Assert.True(Ui.Attendi(Function() f.TextBoxTemp.Text = passo.Item2), f.TextBoxTemp.Text)
                        Next
                        Assert.Equal(65536 - 300, b.Registri()(237))
+                       ' A unit that no longer answers the read of 237: the failure is told, and polling goes on
+                       Banco.Comandi("quit")
+                       Using d As New Dialoghi()
+                           Ui.Clic(f.ButtonTaraturaTemp)
+                           Assert.Equal({Risorse.ReadErr}, d.Testi)
+                       End Using
+                       Assert.True(f.Timer4.Enabled)
                        f.Dispose()
                    End Sub)
         End Using
