@@ -213,13 +213,8 @@ Partial Public Class Procedura_guidata
                         End If
                         Exit Sub
                     End If
-                    ' Both branches exit the Sub, so only the first port in the sorted list is
-                    ' ever tried.
-                    If Not gobootloader(i) Then
-                        visualizzaMsg(My.Resources.NonTrovatoZ)
-                        bootloader_fail()
-                    End If
-                    Exit Sub
+                    If gobootloader(i) Then Exit Sub
+                    bl_reset()
                 Next
             End If
             visualizzaMsg(My.Resources.NonTrovatoZ)
@@ -304,11 +299,13 @@ Partial Public Class Procedura_guidata
         serialCommProc.GetInfo()
         Threading.Thread.Sleep(1000)
         Dim risp As String = serialCommProc.getOutput
-        ' On codes 0 and 2 the port stays open and Timer5 keeps running. The caller handling 2
-        ' stops and closes them itself.
+        ' On code 2 the port stays open and Timer5 keeps running. The caller handling 2 stops
+        ' and closes them itself.
         If risp = "" Then
             Return 2
         ElseIf risp = 65535 Then
+            Timer5.Stop()
+            serialCommProc.portClose()
             Return 0
         End If
         txtFWVersion.Text = risp

@@ -8,7 +8,8 @@ Public Class BootloaderTests
 
     ''' <summary>
     ''' The file also gives a byte at &amp;HFC00, past the end of the application: that page is not
-    ''' written, and the update still ends.
+    ''' written, and the update still ends. A port with nothing on it, which the search tries first
+    ''' (names go in descending order), is passed over.
     ''' </summary>
     <Fact>
     Public Sub UpdateWritesTheHexFileIntoTheUnitsFlash()
@@ -16,7 +17,7 @@ Public Class BootloaderTests
         Dim file As String = Scrivi(righe.Take(righe.Length - 1).Concat({Riga(0, &HC00, &H55), righe.Last()}).ToArray())
         Dim image As New HexImage()
         HexFile.Apri(image, file)
-        Using b As New Banco(True)
+        Using b As New Banco(True, Banco.Porta & "9")
             Ui.Run(Sub()
                        Dim f As Procedura_guidata = Ui.Wizard()
                        Ui.Clic(f.btnAvanti)
@@ -47,13 +48,41 @@ Public Class BootloaderTests
 
     ''' <summary>
     ''' A unit left in its bootloader with an application in flash: the search finds it there,
-    ''' restarts it and connects.
+    ''' restarts it and connects. With no application there, the search opens the update page,
+    ''' and the update goes through.
     ''' </summary>
     <Fact>
     Public Sub SearchRestartsAUnitFoundInItsBootloader()
         Using b As New Banco(True)
             Banco.Comandi("set 259 " & &HA55A)
             ControlliTests.RicercaTrovaLUnita()
+            ' The application erased, as an update cut short leaves it
+            Banco.Comandi("set 259 " & &HA55A)
+            Dim image As New HexImage()
+            HexFile.Apri(image, Firmware())
+            Dim p As New SerialCommandProcessor(image)
+            p.PortName = Banco.Porta
+            p.PortOpen()
+            p.DeleteAll()
+            Assert.True(Ui.Attendi(Function() p.getDeletedAllPages, 30))
+            p.portClose()
+            Ui.Run(Sub()
+                       Dim f As Procedura_guidata = Ui.Wizard()
+                       Ui.Clic(f.btnAvanti)
+                       Using d As New Dialoghi()
+                           Ui.Clic(f.btnRicercaAut)
+                           Assert.Empty(d.Testi)
+                       End Using
+                       Assert.Equal(4, Ui.Pagina(f))
+                       Assert.Equal(Global.EasyQuadaTo.My.Resources.FWAssente, f.txtFWVersion.Text)
+                       Scegli(f, Firmware())
+                       Using d As New Dialoghi()
+                           Ui.Clic(f.btnSendUpdateFw)
+                           Ui.Attendi(Function() d.Testi.Count >= 2, 60)
+                           Assert.Equal({Global.EasyQuadaTo.My.Resources.UpdateWarn, Global.EasyQuadaTo.My.Resources.UpdateOk}, d.Testi)
+                       End Using
+                       f.Dispose()
+                   End Sub)
         End Using
     End Sub
 

@@ -214,7 +214,7 @@ End Class
 ''' <summary>
 ''' The serial line of the tests: a socat pty pair whose program end is UNIT_PORT (default
 ''' /dev/ttyUSB0, as for stubs/start-unit.sh) and, when asked, the unit's simulator on the other
-''' end. Both end with Dispose.
+''' end and a second pair with nothing on it (muta: its program end). All end with Dispose.
 ''' </summary>
 Public Class Banco
     Implements IDisposable
@@ -225,12 +225,19 @@ Public Class Banco
 
     Private ReadOnly socat As Process
     Private ReadOnly unita As Process
+    Private ReadOnly muto As Process
+    Private ReadOnly muta As String
     Private Shared seriale_ As Controlli.clsSeriale
 
-    Public Sub New(ByVal simulatore As Boolean)
+    Public Sub New(ByVal simulatore As Boolean, Optional ByVal muta As String = Nothing)
         socat = Avvia("socat", "pty,raw,echo=0,link=" & Porta & " pty,raw,echo=0,link=" & Capo)
         Attendi(Porta)
         Attendi(Capo)
+        Me.muta = muta
+        If muta IsNot Nothing Then
+            muto = Avvia("socat", "pty,raw,echo=0,link=" & muta & " pty,raw,echo=0")
+            Attendi(muta)
+        End If
         If simulatore Then
             File.Delete(Capo & ".regs")
             unita = Avvia("mono", Path.Combine(radice, "stubs/Unit/bin/Debug/net48/Unit.exe") & " " & Capo)
@@ -292,14 +299,14 @@ Public Class Banco
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If seriale_ IsNot Nothing Then seriale_.Serial_Close()
-        For Each p As Process In {unita, socat}
+        For Each p As Process In {unita, socat, muto}
             If p IsNot Nothing AndAlso Not p.HasExited Then
                 p.Kill()
                 p.WaitForExit()
             End If
         Next
         ' A killed socat leaves its links behind.
-        For Each file As String In {Porta, Capo}
+        For Each file As String In {Porta, Capo, muta}
             Try
                 IO.File.Delete(file)
             Catch ex As Exception
