@@ -27,12 +27,7 @@ Public Class BootloaderTests
                        End Using
                        Assert.Equal(4, Ui.Pagina(f))
                        Assert.Equal("2411", f.txtFWVersion.Text)
-                       Scegli(f, file)
-                       Using d As New Dialoghi()
-                           Ui.Clic(f.btnSendUpdateFw)
-                           Ui.Attendi(Function() d.Testi.Count >= 2, 60)
-                           Assert.Equal({Global.EasyQuadaTo.My.Resources.UpdateWarn, Global.EasyQuadaTo.My.Resources.UpdateOk}, d.Testi)
-                       End Using
+                       Aggiorna(f, file)
                        Assert.Equal(1, Ui.Pagina(f))
                        Assert.Equal("4660", f.txtFWVersion.Text)
                        f.Dispose()
@@ -58,8 +53,9 @@ Public Class BootloaderTests
             ControlliTests.RicercaTrovaLUnita()
             ' The application erased, as an update cut short leaves it
             Banco.Comandi("set 259 " & &HA55A)
+            Dim file As String = Firmware()
             Dim image As New HexImage()
-            HexFile.Apri(image, Firmware())
+            HexFile.Apri(image, file)
             Dim p As New SerialCommandProcessor(image)
             p.PortName = Banco.Porta
             p.PortOpen()
@@ -75,12 +71,7 @@ Public Class BootloaderTests
                        End Using
                        Assert.Equal(4, Ui.Pagina(f))
                        Assert.Equal(Global.EasyQuadaTo.My.Resources.FWAssente, f.txtFWVersion.Text)
-                       Scegli(f, Firmware())
-                       Using d As New Dialoghi()
-                           Ui.Clic(f.btnSendUpdateFw)
-                           Ui.Attendi(Function() d.Testi.Count >= 2, 60)
-                           Assert.Equal({Global.EasyQuadaTo.My.Resources.UpdateWarn, Global.EasyQuadaTo.My.Resources.UpdateOk}, d.Testi)
-                       End Using
+                       Aggiorna(f, file)
                        f.Dispose()
                    End Sub)
         End Using
@@ -122,6 +113,16 @@ Public Class BootloaderTests
             SynchronizationContext.SetSynchronizationContext(New HexImageTests.Contesto(f))
             Ui.Clic(f.btnSelectFWUpdate)
             Ui.Attendi(Function() d.Testi.Contains(Global.EasyQuadaTo.My.Resources.HexSuccess))
+        End Using
+    End Sub
+
+    ''' <summary>Picks the firmware file on page 4 and runs the update, which must end well.</summary>
+    Private Shared Sub Aggiorna(ByVal f As Procedura_guidata, ByVal file As String)
+        Scegli(f, file)
+        Using d As New Dialoghi()
+            Ui.Clic(f.btnSendUpdateFw)
+            Ui.Attendi(Function() d.Testi.Count >= 2, 60)
+            Assert.Equal({Global.EasyQuadaTo.My.Resources.UpdateWarn, Global.EasyQuadaTo.My.Resources.UpdateOk}, d.Testi)
         End Using
     End Sub
 
